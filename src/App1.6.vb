@@ -1,0 +1,475 @@
+Imports Microsoft.Win32
+
+Partial Public Class App1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The check box is inverted: checked hides the window and unchecked shows it again. In Win32
+    ''' show-command terms, 0 hides a window and 1 shows it normally. Each toggle sends one call, so
+    ''' the window state follows the box only while nothing else moves that window.
+    ''' </summary>
+    Private Sub Taskbar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Taskbar.CheckedChanged
+        If Taskbar.Checked = True Then
+            ShowWindow(shelltraywnd, 0)
+        Else
+            ShowWindow(shelltraywnd, 1)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same inverted pattern as the taskbar box, applied to the trayclockwclass handle. The space
+    ''' box below drives this same handle, so whichever of the two boxes changed last decides how
+    ''' that window looks.
+    ''' </summary>
+    Private Sub clock_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clock.CheckedChanged
+        If clock.Checked = True Then
+            ShowWindow(trayclockwclass, 0)
+        Else
+            ShowWindow(trayclockwclass, 1)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Despite its name, this box toggles the traynotifywnd handle, not shelltraywnd. Checked hides
+    ''' it with show command 0, and unchecked restores it with 1.
+    ''' </summary>
+    Private Sub taskbuttons_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles taskbuttons.CheckedChanged
+        If taskbuttons.Checked = True Then
+            ShowWindow(traynotifywnd, 0)
+        Else
+            ShowWindow(traynotifywnd, 1)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This uses show commands 3 and 2 instead of 0 and 1, which in Win32 terms are maximize and
+    ''' minimize. It shares the trayclockwclass handle with the clock box, so it can undo what that
+    ''' box set.
+    ''' </summary>
+    Private Sub space_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles space.CheckedChanged
+        If space.Checked = True Then
+            ShowWindow(trayclockwclass, 3)
+        Else
+            ShowWindow(trayclockwclass, 2)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Restores the default slider positions: 200 for both thumbnail sizes, 16 for all four margins
+    ''' and 400 for the delay. Nothing is written to the system here; the balloon asks the user to
+    ''' press Apply. Each number must lie inside the matching slider's Minimum and Maximum, or the
+    ''' TrackBar throws ArgumentOutOfRangeException.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' The quoted numbers are converted to Integer implicitly before they are assigned to
+        ' TrackBar.Value.
+        minthumbnail.Value = "200"
+        maxthumbnail.Value = "200"
+        topmargin.Value = "16"
+        bottommargin.Value = "16"
+        leftmargin.Value = "16"
+        rightmargin.Value = "16"
+        delaytime.Value = "400"
+        ' Setting TrackBar.Value from code does not raise Scroll, so the paired text boxes would
+        ' keep their old numbers unless they are set here too. Keep each text equal to its
+        ' slider's value above, for example slide1 with minthumbnail at 200.
+        slide1.Text = "200"
+        slide11.Text = "200"
+        slide2.Text = "16"
+        slide3.Text = "16"
+        slide4.Text = "16"
+        slide5.Text = "16"
+        val.Text = "400"
+        ' The first argument is the requested balloon timeout in milliseconds.
+        NotifyIcon1.ShowBalloonTip(7000, "Just Click Apply!", "Please click ""Apply"" button for changes to take place.", ToolTipIcon.Info)
+    End Sub
+
+    Private Sub About_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        About.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Scroll fires only when the user moves the slider, so this copies the new value into its text
+    ''' box. The Integer is converted to text implicitly. This pairing holds minthumbnail with
+    ''' slide1, topmargin with slide2, bottommargin with slide3, leftmargin with slide4, rightmargin
+    ''' with slide5, maxthumbnail with slide11 and delaytime with val.
+    ''' </summary>
+    Private Sub TrackBar11_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minthumbnail.Scroll
+        slide1.Text = minthumbnail.Value
+    End Sub
+
+    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles topmargin.Scroll
+        slide2.Text = topmargin.Value
+    End Sub
+
+    Private Sub TrackBar3_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bottommargin.Scroll
+        slide3.Text = bottommargin.Value
+    End Sub
+
+    Private Sub TrackBar4_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles leftmargin.Scroll
+        slide4.Text = leftmargin.Value
+    End Sub
+
+    Private Sub TrackBar5_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rightmargin.Scroll
+        slide5.Text = rightmargin.Value
+    End Sub
+
+    Private Sub TrackBar7_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maxthumbnail.Scroll
+        slide11.Text = maxthumbnail.Value
+    End Sub
+
+    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delaytime.Scroll
+        val.Text = delaytime.Value
+    End Sub
+
+    ''' <summary>
+    ''' The three performance sliders show their value in a Label rather than a TextBox, so the user
+    ''' cannot type a value back into them.
+    ''' </summary>
+    Private Sub firstbar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles firstbar.Scroll
+        first.Text = firstbar.Value
+    End Sub
+
+    Private Sub secondbar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles secondbar.Scroll
+        second.Text = secondbar.Value
+    End Sub
+
+    Private Sub thirdbar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thirdbar.Scroll
+        third.Text = thirdbar.Value
+    End Sub
+
+    ''' <summary>
+    ''' Writes AUOptions as a DWORD under HKLM
+    ''' SOFTWARE\Microsoft\Windows\CurrentVersion\WindowsUpdate\AutoUpdate, and the string "3" is
+    ''' converted to that DWORD. OpenSubKey returns Nothing when a key does not exist, so a missing
+    ''' key anywhere in the chain ends in a NullReferenceException. Opening HKLM keys for writing
+    ''' needs administrator rights, otherwise the call throws.
+    ''' </summary>
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("WindowsUpdate", True).OpenSubKey("AutoUpdate", True).SetValue("AUOptions", "3", RegistryValueKind.DWord)
+    End Sub
+
+
+    ''' <summary>
+    ''' Each side-menu handler follows the same steps. It sets the bottom buttons, bolds its own
+    ''' link and sets the other links to regular, removes every page, then adds back only its
+    ''' section's pages. The System Info section is the only one that hides Button1, Button3,
+    ''' Button4 and Button5, and Button3 is the close button.
+    ''' </summary>
+    Private Sub sidesysinfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sidesysinfo.LinkClicked
+        Button5.Visible = False
+        Button4.Visible = False
+        Button3.Visible = False
+        Button1.Visible = False
+        ' Every link font takes its family and size from sidesysinfo.Font. Changing that label's
+        ' font therefore changes the base for all the others, while the style is always passed
+        ' explicitly.
+        sidesysinfo.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        sidecustomiza.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideuser.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideperformance.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidesecurity.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+
+        ' Removing a page that is not in the collection does nothing, so all pages can be removed
+        ' without checking which ones are shown.
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Remove(UserAccounts)
+        TabControl1.TabPages.Remove(Taskbar1)
+        TabControl1.TabPages.Remove(Security)
+        TabControl1.TabPages.Remove(Performance)
+        TabControl1.TabPages.Remove(FileExplorer)
+        TabControl1.TabPages.Remove(Additional)
+        TabControl1.TabPages.Remove(Start1)
+        TabControl1.TabPages.Remove(About)
+        TabControl1.TabPages.Remove(ThisPc)
+        TabControl1.TabPages.Remove(ModernUI)
+        TabControl1.TabPages.Remove(IE)
+        TabControl1.TabPages.Remove(DesktopContextMenu)
+        TabControl1.TabPages.Remove(Start2)
+        TabControl1.TabPages.Remove(ModernApps)
+        TabControl1.TabPages.Remove(FileExplorer2)
+        ' A page added after the full removal appears as the only tab, so the section always opens
+        ' on it.
+        TabControl1.TabPages.Add(SysInfo)
+    End Sub
+
+    Private Sub sidecustomiza_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sidecustomiza.LinkClicked
+        Button5.Visible = True
+        Button4.Visible = True
+        Button3.Visible = True
+        Button1.Visible = True
+        sidesysinfo.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecustomiza.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        sideuser.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideperformance.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidesecurity.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Remove(UserAccounts)
+        TabControl1.TabPages.Remove(Taskbar1)
+        TabControl1.TabPages.Remove(Security)
+        TabControl1.TabPages.Remove(Performance)
+        TabControl1.TabPages.Remove(FileExplorer)
+        TabControl1.TabPages.Remove(Additional)
+        TabControl1.TabPages.Remove(Start1)
+        TabControl1.TabPages.Remove(About)
+        TabControl1.TabPages.Remove(ModernUI)
+        TabControl1.TabPages.Remove(IE)
+        TabControl1.TabPages.Remove(DesktopContextMenu)
+        TabControl1.TabPages.Remove(ThisPc)
+        TabControl1.TabPages.Remove(Start2)
+        TabControl1.TabPages.Remove(ModernApps)
+        TabControl1.TabPages.Remove(FileExplorer2)
+        ' Pages appear as tabs in the order they are added, so this order sets the tab order of
+        ' the customization section.
+        TabControl1.TabPages.Add(Taskbar1)
+        TabControl1.TabPages.Add(FileExplorer)
+        TabControl1.TabPages.Add(ModernUI)
+        TabControl1.TabPages.Add(Start1)
+        TabControl1.TabPages.Add(Start2)
+        TabControl1.TabPages.Add(ThisPc)
+    End Sub
+
+    Private Sub sideuser_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideuser.LinkClicked
+        'Change section
+        Button5.Visible = True
+        Button4.Visible = True
+        Button3.Visible = True
+        Button1.Visible = True
+        sidesysinfo.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecustomiza.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideuser.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        sideperformance.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidesecurity.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Remove(UserAccounts)
+        TabControl1.TabPages.Remove(Taskbar1)
+        TabControl1.TabPages.Remove(Security)
+        TabControl1.TabPages.Remove(Performance)
+        TabControl1.TabPages.Remove(FileExplorer)
+        TabControl1.TabPages.Remove(Additional)
+        TabControl1.TabPages.Remove(Start1)
+        TabControl1.TabPages.Remove(About)
+        TabControl1.TabPages.Remove(ModernUI)
+        TabControl1.TabPages.Remove(IE)
+        TabControl1.TabPages.Remove(DesktopContextMenu)
+        TabControl1.TabPages.Remove(ThisPc)
+        TabControl1.TabPages.Remove(Start2)
+        TabControl1.TabPages.Remove(ModernApps)
+        TabControl1.TabPages.Remove(FileExplorer2)
+        TabControl1.TabPages.Add(UserAccounts)
+    End Sub
+
+    Private Sub sideperformance_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideperformance.LinkClicked
+        Button5.Visible = True
+        Button4.Visible = True
+        Button3.Visible = True
+        Button1.Visible = True
+        sidesysinfo.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecustomiza.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideuser.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideperformance.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        sidesecurity.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Remove(UserAccounts)
+        TabControl1.TabPages.Remove(Taskbar1)
+        TabControl1.TabPages.Remove(Security)
+        TabControl1.TabPages.Remove(Performance)
+        TabControl1.TabPages.Remove(FileExplorer)
+        TabControl1.TabPages.Remove(Additional)
+        TabControl1.TabPages.Remove(Start1)
+        TabControl1.TabPages.Remove(About)
+        TabControl1.TabPages.Remove(ModernUI)
+        TabControl1.TabPages.Remove(IE)
+        TabControl1.TabPages.Remove(ThisPc)
+        TabControl1.TabPages.Remove(Start2)
+        TabControl1.TabPages.Remove(ModernApps)
+        TabControl1.TabPages.Remove(FileExplorer2)
+        TabControl1.TabPages.Add(Performance)
+    End Sub
+
+    Private Sub sidesecurity_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sidesecurity.LinkClicked
+        Button5.Visible = True
+        Button4.Visible = True
+        Button3.Visible = True
+        Button1.Visible = True
+        sidesysinfo.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecustomiza.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideuser.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideperformance.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidesecurity.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Remove(UserAccounts)
+        TabControl1.TabPages.Remove(Taskbar1)
+        TabControl1.TabPages.Remove(Security)
+        TabControl1.TabPages.Remove(Performance)
+        TabControl1.TabPages.Remove(FileExplorer)
+        TabControl1.TabPages.Remove(Additional)
+        TabControl1.TabPages.Remove(Start1)
+        TabControl1.TabPages.Remove(About)
+        TabControl1.TabPages.Remove(ModernUI)
+        TabControl1.TabPages.Remove(IE)
+        TabControl1.TabPages.Remove(DesktopContextMenu)
+        TabControl1.TabPages.Remove(ThisPc)
+        TabControl1.TabPages.Remove(Start2)
+        TabControl1.TabPages.Remove(ModernApps)
+        TabControl1.TabPages.Remove(FileExplorer2)
+        TabControl1.TabPages.Add(Security)
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideadditional.LinkClicked
+        Button5.Visible = True
+        Button4.Visible = True
+        Button3.Visible = True
+        Button1.Visible = True
+        sidesysinfo.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecustomiza.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideuser.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideperformance.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidesecurity.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Remove(UserAccounts)
+        TabControl1.TabPages.Remove(Taskbar1)
+        TabControl1.TabPages.Remove(Security)
+        TabControl1.TabPages.Remove(Performance)
+        TabControl1.TabPages.Remove(FileExplorer)
+        TabControl1.TabPages.Remove(Additional)
+        TabControl1.TabPages.Remove(Start1)
+        TabControl1.TabPages.Remove(About)
+        TabControl1.TabPages.Remove(ModernUI)
+        TabControl1.TabPages.Remove(IE)
+        TabControl1.TabPages.Remove(DesktopContextMenu)
+        TabControl1.TabPages.Remove(ThisPc)
+        TabControl1.TabPages.Remove(Start2)
+        TabControl1.TabPages.Remove(ModernApps)
+        TabControl1.TabPages.Remove(FileExplorer2)
+        TabControl1.TabPages.Add(Additional)
+    End Sub
+
+    ''' <summary>
+    ''' The three slideshow options only take effect with the slideshow on, so they are greyed out
+    ''' whenever the box is unchecked.
+    ''' </summary>
+    Private Sub enableslideshow_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enableslideshow.CheckedChanged
+        If enableslideshow.Checked Then
+            sevenonbattery.Enabled = True
+            usethosepicswhich.Enabled = True
+            slideshowdura.Enabled = True
+        Else
+            sevenonbattery.Enabled = False
+            usethosepicswhich.Enabled = False
+            slideshowdura.Enabled = False
+
+        End If
+    End Sub
+
+
+    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideie.LinkClicked
+        Button5.Visible = True
+        Button4.Visible = True
+        Button3.Visible = True
+        Button1.Visible = True
+        sidesysinfo.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecustomiza.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideuser.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideperformance.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidesecurity.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Remove(UserAccounts)
+        TabControl1.TabPages.Remove(Taskbar1)
+        TabControl1.TabPages.Remove(Security)
+        TabControl1.TabPages.Remove(Performance)
+        TabControl1.TabPages.Remove(FileExplorer)
+        TabControl1.TabPages.Remove(Additional)
+        TabControl1.TabPages.Remove(Start1)
+        TabControl1.TabPages.Remove(About)
+        TabControl1.TabPages.Remove(ModernUI)
+        TabControl1.TabPages.Remove(IE)
+        TabControl1.TabPages.Remove(DesktopContextMenu)
+        TabControl1.TabPages.Remove(ThisPc)
+        TabControl1.TabPages.Remove(Start2)
+        TabControl1.TabPages.Remove(ModernApps)
+        TabControl1.TabPages.Remove(FileExplorer2)
+        TabControl1.TabPages.Add(IE)
+    End Sub
+
+    ''' <summary>
+    ''' Setting the text here raises TextChanged, which writes the value back to the slider. That
+    ''' cannot loop, because assigning Value from code does not raise Scroll again.
+    ''' </summary>
+    Private Sub lefttoright_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lefttoright.Scroll
+        textlefttoright.Text = lefttoright.Value
+    End Sub
+
+    Private Sub righttoleft_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles righttoleft1.Scroll
+        textrighttoleft.Text = righttoleft1.Value
+    End Sub
+
+    Private Sub usernameslide_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles usernameslide.Scroll
+        textusernameslide.Text = usernameslide.Value
+    End Sub
+
+    Private Sub userpictureslide_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles userpictureslide.Scroll
+        textuserpicture.Text = userpictureslide.Value
+    End Sub
+
+    ''' <summary>
+    ''' The text is converted to Integer implicitly. Empty or non-numeric text throws
+    ''' InvalidCastException, and a number outside the slider's Minimum and Maximum throws
+    ''' ArgumentOutOfRangeException. Any keystroke that leaves the box in such a state, such as
+    ''' clearing it, reaches this line.
+    ''' </summary>
+    Private Sub textlefttoright_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textlefttoright.TextChanged
+        lefttoright.Value = textlefttoright.Text
+    End Sub
+
+    ''' <summary>
+    ''' The same conversion and range rules apply as for textlefttoright.
+    ''' </summary>
+    Private Sub textrighttoleft_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textrighttoleft.TextChanged
+        righttoleft1.Value = textrighttoleft.Text
+    End Sub
+
+    Private Sub textusernameslide_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textusernameslide.TextChanged
+        usernameslide.Value = textusernameslide.Text
+    End Sub
+
+    Private Sub textuserpicture_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textuserpicture.TextChanged
+        userpictureslide.Value = textuserpicture.Text
+    End Sub
+
+    ''' <summary>
+    ''' Closing this form is the only action of Button3. The System Info section hides this button.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
+End Class
