@@ -19,8 +19,6 @@ Partial Public Class App1
     Dim traynotifywnd As Integer = FindWindowEx(shelltraywnd, 0, "traynotifywnd", vbNullString)
     Dim trayclockwclass As Integer = FindWindowEx(traynotifywnd, 0, "trayclockwclass", vbNullString)
 
-    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, _
-    ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
 #End Region
 
 #End Region

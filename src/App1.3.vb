@@ -40,7 +40,7 @@ Partial Public Class App1
         For Each currentFile As String In IO.Directory.GetFiles("C:\Windows\Performance\WinSAT\DataStore\", "*Formal.Assessment (Initial).WinSAT.xml", SearchOption.TopDirectoryOnly)
             Try
                 Dim ndoc As XDocument = XDocument.Load(currentFile, LoadOptions.SetBaseUri)
-                Dim Version = (From el In ndoc.Descendants(elements) Select el.Value).FirstOrDefault
+                Dim Version = (From el In ndoc.Descendants(SystemScorepath) Select el.Value).FirstOrDefault
                 wei.Text = Version & " Windows Experience Index"
             Catch ex As Exception
                 wei.Text = "Not Available"

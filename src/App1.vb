@@ -49,7 +49,7 @@ Imports System.Runtime.InteropServices
     ''' the first child. Nothing for either string matches any class or title. The result is 0 when
     ''' no window matches, and that 0 must not be passed on as a real handle.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
+    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, <MarshalAs(UnmanagedType.LPTStr)> ByVal lpsz1 As String, <MarshalAs(UnmanagedType.LPTStr)> ByVal lpsz2 As String) As Integer
     ''' <summary>
     ''' nCmdShow takes the Win32 show commands; for example, 0 hides the window and 5 shows it at
     ''' its current size and position. The return value tells whether the window was visible before

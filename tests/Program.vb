@@ -1,0 +1,35 @@
+Imports System.IO
+Imports System.Reflection
+
+' The tests share one scratch Windows and one user interface, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program's form for a test the way the program starts it, and raises the events that
+''' only a user can raise.
+''' </summary>
+Friend Module Program
+
+    ''' <summary>
+    ''' Creates the main form through My.Application's OnCreateMainForm and shows it, which runs
+    ''' Form1_Load against the scratch Windows.
+    ''' </summary>
+    Function StartProgram() As App1
+        ' The runner moves to the tests' folder; the program runs where its C: drive is.
+        Directory.SetCurrentDirectory(Environment.GetEnvironmentVariable("SCRATCH"))
+        Dim application As New Ultimate_Windows_Tweaker_3.My.MyApplication
+        Dim type = application.GetType()
+        type.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(application, Nothing)
+        Dim form As App1 = type.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(application)
+        form.Show()
+        Return form
+    End Function
+
+    ''' <summary>
+    ''' Raises a protected On... event method of a control, as a user's click or scroll does.
+    ''' </summary>
+    Sub Raise(control As Control, method As String, e As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+End Module
