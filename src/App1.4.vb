@@ -600,7 +600,6 @@ Partial Public Class App1
             Me.Button5.Visible = False
             Me.Button4.Visible = False
             Me.Button3.Visible = False
-            Me.Button1.Visible = False
             ' The side label of the page shown at start is bold and the others regular. All six
             ' fonts take their family and size from sidesysinfo, so the labels stay uniform only
             ' while that control's font is the reference.
@@ -850,6 +849,9 @@ Partial Public Class App1
             ' Re-adds the one page visible at start-up. It must come after the removals above, or
             ' the page would be removed again.
             TabControl1.TabPages.Add(SysInfo)
+            ' Apply is hidden after the page is added: under Mono adding the first page selects it,
+            ' and TabControl1.Selected then shows Apply.
+            Me.Button1.Visible = False
             If My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Control", True).OpenSubKey("FileSystem", True).GetValue("NtfsDisableEncryption", 0) = 1 Then
                 disableencryptingfile.Checked = True
             End If

@@ -84,8 +84,45 @@ Partial Public Class App1
         NotifyIcon1.ShowBalloonTip(7000, "Just Click Apply!", "Please click ""Apply"" button for changes to take place.", ToolTipIcon.Info)
     End Sub
 
-    Private Sub About_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        About.Show()
+    ''' <summary>
+    ''' Shows the About page alone, the way System Information is shown: the bottom buttons hidden,
+    ''' this link bold and the others regular.
+    ''' </summary>
+    Private Sub About_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideabout.LinkClicked
+        sidesysinfo_LinkClicked(sender, e)
+        sidesysinfo.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
+        TabControl1.TabPages.Remove(SysInfo)
+        TabControl1.TabPages.Add(About)
+        Button1.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The publisher's name in the sidebar and on the About page, and the sidebar logo, open the
+    ''' publisher's web page. Web pages open through explorer.exe, as the desktop menu's links do.
+    ''' </summary>
+    Private Sub Publisher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click, PictureBox3.Click, LinkLabel1.LinkClicked
+        Process.Start("explorer.exe", "https://contoso-labs.example/")
+    End Sub
+
+    Private Sub Author_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel2.LinkClicked
+        Process.Start("explorer.exe", "https://cyratra-prinevex.example/")
+    End Sub
+
+    Private Sub Support_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel3.LinkClicked
+        Process.Start("explorer.exe", "https://forums.selrefen.example/")
+    End Sub
+
+    Private Sub CheckForUpdates_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel4.LinkClicked
+        Process.Start("explorer.exe", "https://contoso-labs.example/tweaker/updates")
+    End Sub
+
+    Private Sub ReportABug_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel5.LinkClicked
+        Process.Start("explorer.exe", "https://contoso-labs.example/tweaker/report-a-bug")
+    End Sub
+
+    Private Sub HomePage_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel6.LinkClicked
+        Process.Start("explorer.exe", "https://contoso-labs.example/tweaker/")
     End Sub
 
     ''' <summary>
@@ -160,7 +197,6 @@ Partial Public Class App1
         Button5.Visible = False
         Button4.Visible = False
         Button3.Visible = False
-        Button1.Visible = False
         ' Every link font takes its family and size from sidesysinfo.Font. Changing that label's
         ' font therefore changes the base for all the others, while the style is always passed
         ' explicitly.
@@ -195,6 +231,9 @@ Partial Public Class App1
         ' A page added after the full removal appears as the only tab, so the section always opens
         ' on it.
         TabControl1.TabPages.Add(SysInfo)
+        ' Apply is hidden after the page is added: under Mono adding the first page selects it,
+        ' and TabControl1.Selected then shows Apply.
+        Button1.Visible = False
     End Sub
 
     Private Sub sidecustomiza_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sidecustomiza.LinkClicked
@@ -296,6 +335,7 @@ Partial Public Class App1
         TabControl1.TabPages.Remove(About)
         TabControl1.TabPages.Remove(ModernUI)
         TabControl1.TabPages.Remove(IE)
+        TabControl1.TabPages.Remove(DesktopContextMenu)
         TabControl1.TabPages.Remove(ThisPc)
         TabControl1.TabPages.Remove(Start2)
         TabControl1.TabPages.Remove(ModernApps)

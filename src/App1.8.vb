@@ -538,7 +538,6 @@ Partial Public Class App1
         Button4.Visible = True
         Button3.Visible = True
 
-        Button1.Visible = False
 
         ' All sidebar fonts are rebuilt from sidesysinfo's family and size. sidesysinfo is reset
         ' first, so every later line reads the same family and size, and only the style differs.
@@ -578,6 +577,9 @@ Partial Public Class App1
         TabControl1.TabPages.Add(ModernApps)
         TabControl1.TabPages.Add(DesktopContextMenu)
         TabControl1.TabPages.Add(FileExplorer2)
+        ' Apply is hidden after the page is added: under Mono adding the first page selects it,
+        ' and TabControl1.Selected then shows Apply.
+        Button1.Visible = False
 
 
     End Sub

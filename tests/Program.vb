@@ -32,4 +32,16 @@ Friend Module Program
         control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
+    ''' <summary>
+    ''' Waits up to five seconds for the stand-in programs' log to hold the line.
+    ''' </summary>
+    Function StubsReported(line As String) As Boolean
+        Dim log = Path.Combine(Environment.GetEnvironmentVariable("SCRATCH"), "stubs.log")
+        For attempt = 1 To 50
+            If File.Exists(log) AndAlso File.ReadAllLines(log).Contains(line) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
 End Module
