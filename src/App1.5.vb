@@ -376,7 +376,7 @@ Partial Public Class App1
         If showdesktopback.Checked = True Then
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).SetValue("MotionAccentId_v1.00", "219", Microsoft.Win32.RegistryValueKind.DWord)
 
-        ElseIf My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).GetValue("MotionAccentId_v1.00", 200) < 219 Then
+        ElseIf My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).GetValue("MotionAccentId_v1.00", 200) >= 219 Then
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).DeleteValue("MotionAccentId_v1.00", False)
             If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).GetValue("MotionAccentId_v1.00", 200) > 219 Then
                 My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Accent", True).DeleteValue("MotionAccentId_v1.00", False)
@@ -495,7 +495,7 @@ Partial Public Class App1
         If enabledetectionof.Checked = True Then
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies", True).CreateSubKey("System").SetValue("EnableInstallerDetection", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies", True).CreateSubKey("System").DeleteValue("EnableInstallerDetection", False)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies", True).CreateSubKey("System").SetValue("EnableInstallerDetection", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If enableadminapproval.Checked = True Then
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies", True).CreateSubKey("System").SetValue("FilterAdministratorToken", 1, Microsoft.Win32.RegistryValueKind.DWord)
@@ -521,12 +521,12 @@ Partial Public Class App1
         ' The Text is converted implicitly to a number and scaled into twips at 15 per pixel. For
         ' example, "4" gives -60, stored as the string "-60". Text that is not numeric throws, and
         ' the old value stays.
-        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop\WindowMetrics", True).SetValue("PaddedBorderWidth", changewindowpaddingsize.Text * -15, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop\WindowMetrics", True).SetValue("PaddedBorderWidth", CStr(changewindowpaddingsize.Text * -15), Microsoft.Win32.RegistryValueKind.String)
 
         If disableaerosnap.Checked = True Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("WindowArrangementActive", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("WindowArrangementActive", "0", Microsoft.Win32.RegistryValueKind.String)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("WindowArrangementActive", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("WindowArrangementActive", "1", Microsoft.Win32.RegistryValueKind.String)
         End If
         If launchfoldersina.Checked = True Then
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("SeparateProcess", 1, Microsoft.Win32.RegistryValueKind.DWord)
@@ -849,7 +849,7 @@ Partial Public Class App1
 
         ' CursorBlinkRate is stored as a string, while CaretWidth just above is a DWORD. Each
         ' keeps the kind already used for it.
-        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("CursorBlinkRate", cursorblinkingtime.Value, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("CursorBlinkRate", CStr(cursorblinkingtime.Value), Microsoft.Win32.RegistryValueKind.String)
         If disablehibernate.Checked = True Then
             ' Shell returns as soon as powercfg starts and does not wait for it. A refusal, such
             ' as one caused by missing elevation, is never seen here.
@@ -1144,16 +1144,16 @@ Partial Public Class App1
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).CreateSubKey("Advanced").SetValue("ExtendedUIHoverTime", delaytime.Value, Microsoft.Win32.RegistryValueKind.DWord)
         ' Timeouts under Control Panel\Desktop are stored as strings in milliseconds, e.g. 2000
         ' becomes "2000".
-        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).CreateSubKey("Desktop").SetValue("WaitToKillAppTimeout", firstbar.Value, Microsoft.Win32.RegistryValueKind.String)
-        My.Computer.Registry.LocalMachine.OpenSubKey("System", True).OpenSubKey("ControlSet001", True).OpenSubKey("Control", True).SetValue("WaitToKillServiceTimeout", secondbar.Value, Microsoft.Win32.RegistryValueKind.String)
-        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).CreateSubKey("Desktop").SetValue("HungAppTimeout", thirdbar.Value, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).CreateSubKey("Desktop").SetValue("WaitToKillAppTimeout", CStr(firstbar.Value), Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.LocalMachine.OpenSubKey("System", True).OpenSubKey("ControlSet001", True).OpenSubKey("Control", True).SetValue("WaitToKillServiceTimeout", CStr(secondbar.Value), Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).CreateSubKey("Desktop").SetValue("HungAppTimeout", CStr(thirdbar.Value), Microsoft.Win32.RegistryValueKind.String)
         If autoendnonrespon.Checked = True Then
 
             ' With String kind, the integer 1 or 0 is stored as "1" or "0", matching the string
             ' type of the other Desktop values.
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("AutoEndTasks", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("AutoEndTasks", "1", Microsoft.Win32.RegistryValueKind.String)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("AutoEndTasks", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("AutoEndTasks", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
         If restartshellauto.Checked = True Then
 
@@ -1168,10 +1168,10 @@ Partial Public Class App1
             ' becomes "1".
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).CreateSubKey("AlwaysUnloadDLL")
             ' With String kind, the integer 1 is stored as "1" in the key's default value.
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("AlwaysUnloadDLL", True).SetValue("", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("AlwaysUnloadDLL", True).SetValue("", "1", Microsoft.Win32.RegistryValueKind.String)
         Else
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).CreateSubKey("AlwaysUnloadDLL")
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("AlwaysUnloadDLL", True).SetValue("", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("AlwaysUnloadDLL", True).SetValue("", "0", Microsoft.Win32.RegistryValueKind.String)
 
         End If
         If disableautomaticfolderviewdis.Checked = True Then

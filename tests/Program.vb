@@ -33,6 +33,20 @@ Friend Module Program
     End Sub
 
     ''' <summary>
+    ''' Answers the next message box that the program shows with the given button.
+    ''' </summary>
+    Sub AnswerNextMessageBox(answer As DialogResult)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
+                                   If box Is Nothing Then Return
+                                   timer.Dispose()
+                                   box.DialogResult = answer
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>
     ''' Waits up to five seconds for the stand-in programs' log to hold the line.
     ''' </summary>
     Function StubsReported(line As String) As Boolean

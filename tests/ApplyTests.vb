@@ -1,0 +1,115 @@
+Imports Microsoft.Win32
+
+Public Class ApplyTests
+
+    ''' <summary>
+    ''' Changes controls on the started program, clicks Apply and starts the program again on the
+    ''' same registry.
+    ''' </summary>
+    Private Shared Function ApplyAndRestart(change As Action(Of App1)) As App1
+        Using form = StartProgram()
+            change(form)
+            Raise(form.Button1, "OnClick", EventArgs.Empty)
+        End Using
+        Return StartProgram()
+    End Function
+
+    <Fact>
+    Public Sub CheckboxesComeBackAsAppliedWhateverTheirPolarity()
+        Using form = ApplyAndRestart(Sub(program)
+                                         program.enablecheckbox.Checked = True
+                                         program.hidepower.Checked = True
+                                         program.enabletilelock.Checked = True
+                                         program.enabledetectionof.Checked = False
+                                     End Sub)
+            Assert.True(form.enablecheckbox.Checked)
+            Assert.True(form.hidepower.Checked)
+            Assert.True(form.enabletilelock.Checked)
+            Assert.False(form.enabledetectionof.Checked)
+        End Using
+        Assert.Equal(0, Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\ImmersiveShell\Launcher").GetValue("Launcher_ShowPowerButtonOnStartScreen"))
+    End Sub
+
+    <Fact>
+    Public Sub DesktopBackgroundOnStartCanBeSetAndCleared()
+        Using form = ApplyAndRestart(Sub(program) program.showdesktopback.Checked = True)
+            Assert.True(form.showdesktopback.Checked)
+        End Using
+        Using form = ApplyAndRestart(Sub(program) program.showdesktopback.Checked = False)
+            Assert.False(form.showdesktopback.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ServiceStartTypeComesBack()
+        Using form = ApplyAndRestart(Sub(program) program.disablewinupdate.Checked = True)
+            Assert.True(form.disablewinupdate.Checked)
+        End Using
+        Assert.Equal(4, Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\wuauserv").GetValue("Start"))
+    End Sub
+
+    <Fact>
+    Public Sub InternetExplorerYesNoFlagsComeBack()
+        Using form = ApplyAndRestart(Sub(program)
+                                         program.checkexecsign.Checked = False
+                                         program.showhttpserror.Checked = True
+                                     End Sub)
+            Assert.False(form.checkexecsign.Checked)
+            Assert.True(form.showhttpserror.Checked)
+        End Using
+        Assert.Equal("no", Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\Download").GetValue("CheckExeSignatures"))
+    End Sub
+
+    <Fact>
+    Public Sub SlidersStoredAsStringsComeBack()
+        Using form = ApplyAndRestart(Sub(program)
+                                         program.scrollbarwidth.Value = 300
+                                         program.firstbar.Value = 5000
+                                     End Sub)
+            Assert.Equal(300, form.scrollbarwidth.Value)
+            Assert.Equal(5000, form.firstbar.Value)
+            Assert.Equal("5000", form.first.Text)
+        End Using
+        Assert.Equal("-300", Registry.CurrentUser.OpenSubKey("Control Panel\Desktop\WindowMetrics").GetValue("ScrollWidth"))
+    End Sub
+
+    <Fact>
+    Public Sub SecondLevelCacheSizeComesBack()
+        Using form = ApplyAndRestart(Sub(program) program.twomb.Checked = True)
+            Assert.True(form.twomb.Checked)
+        End Using
+        Assert.Equal(2048, Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management").GetValue("SecondLevelDataCache"))
+    End Sub
+
+    <Fact>
+    Public Sub LogonNoticeTextsComeBack()
+        Using form = ApplyAndRestart(Sub(program)
+                                         program.TextBox1.Text = "Notice"
+                                         program.RichTextBox1.Text = "Authorised users only."
+                                     End Sub)
+            Assert.Equal("Notice", form.TextBox1.Text)
+            Assert.Equal("Authorised users only.", form.RichTextBox1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HibernationIsTurnedOffThroughPowercfg()
+        ApplyAndRestart(Sub(program) program.disablehibernate.Checked = True).Dispose()
+        Assert.True(StubsReported("powercfg -h off"))
+    End Sub
+
+    <Theory>
+    <InlineData(DialogResult.Yes, True)>
+    <InlineData(DialogResult.No, False)>
+    Public Sub ClosingAfterApplyOffersARestart(answer As DialogResult, restarts As Boolean)
+        Dim log = IO.Path.Combine(Environment.GetEnvironmentVariable("SCRATCH"), "stubs.log")
+        IO.File.Delete(log)
+        Dim form = StartProgram()
+        Raise(form.Button1, "OnClick", EventArgs.Empty)
+        AnswerNextMessageBox(answer)
+        form.Close()
+        Assert.Equal(restarts, IO.File.Exists(log) AndAlso IO.File.ReadAllLines(log).Contains("Win32Shutdown 6 0"))
+        Assert.Equal(0, Registry.CurrentUser.OpenSubKey("Software\Ultimate Windows Tweaker").GetValue("Applied"))
+    End Sub
+
+End Class
