@@ -54,7 +54,7 @@ Partial Public Class App1
             ' branch below then forces "Middle" and disables the list. Every desktop menu entry
             ' that follows uses the same pattern.
             cbreadinglist.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Reading List", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Reading List") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Reading List", StringComparer.OrdinalIgnoreCase) = True Then
                 modreadinglist.Checked = True
             Else
                 ' With no key there is no stored position, so the list shows "Middle" and stays
@@ -63,92 +63,91 @@ Partial Public Class App1
                 Me.cbreadinglist.Enabled = False
             End If
             cbstore.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Store", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Store") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Store", StringComparer.OrdinalIgnoreCase) = True Then
                 modStore.Checked = True
             Else
                 Me.cbstore.SelectedItem = "Middle"
                 Me.cbstore.Enabled = False
             End If
             cbvideo.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Video", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Video") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Video", StringComparer.OrdinalIgnoreCase) = True Then
                 modVideo.Checked = True
             Else
                 Me.cbvideo.SelectedItem = "Middle"
                 Me.cbvideo.Enabled = False
             End If
             cbcalender.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Calender", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Calender") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Calender", StringComparer.OrdinalIgnoreCase) = True Then
                 modCalender.Checked = True
             Else
                 Me.cbcalender.SelectedItem = "Middle"
                 Me.cbcalender.Enabled = False
             End If
             cbsports.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Sports", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Sports") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Sports", StringComparer.OrdinalIgnoreCase) = True Then
                 modSports.Checked = True
             Else
                 Me.cbsports.SelectedItem = "Middle"
                 Me.cbsports.Enabled = False
             End If
             cbweather.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Weather", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Weather") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Weather", StringComparer.OrdinalIgnoreCase) = True Then
                 modweather.Checked = True
             Else
                 Me.cbweather.SelectedItem = "Middle"
                 Me.cbweather.Enabled = False
             End If
-            ' This entry reads no Position value, so when the Games key exists cbgames keeps the
-            ' selection the designer gave it.
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Games") = True Then
+            cbgames.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Games", True).GetValue("Position", "Middle")
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Games", StringComparer.OrdinalIgnoreCase) = True Then
                 modgames.Checked = True
             Else
                 Me.cbgames.SelectedItem = "Middle"
                 Me.cbgames.Enabled = False
             End If
             cbfinance.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Finance", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Finance") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Finance", StringComparer.OrdinalIgnoreCase) = True Then
                 modfinance.Checked = True
             Else
                 Me.cbfinance.SelectedItem = "Middle"
                 Me.cbfinance.Enabled = False
             End If
             cbmusic.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Music", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Music") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Music", StringComparer.OrdinalIgnoreCase) = True Then
                 modmusic.Checked = True
             Else
                 Me.cbmusic.SelectedItem = "Middle"
                 Me.cbmusic.Enabled = False
             End If
             cbmail.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Mail", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Mail") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Mail", StringComparer.OrdinalIgnoreCase) = True Then
                 modmail.Checked = True
             Else
                 Me.cbmail.SelectedItem = "Middle"
                 Me.cbmail.Enabled = False
             End If
             cbpeople.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("People", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("People") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("People", StringComparer.OrdinalIgnoreCase) = True Then
                 modpeople.Checked = True
             Else
                 Me.cbpeople.SelectedItem = "Middle"
                 Me.cbpeople.Enabled = False
             End If
             cbmaps.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Maps", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Maps") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Maps", StringComparer.OrdinalIgnoreCase) = True Then
                 modmaps.Checked = True
             Else
                 Me.cbmaps.SelectedItem = "Middle"
                 Me.cbmaps.Enabled = False
             End If
             cbtravel.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Travel", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Travel") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Travel", StringComparer.OrdinalIgnoreCase) = True Then
                 modtravel.Checked = True
             Else
                 Me.cbtravel.SelectedItem = "Middle"
                 Me.cbtravel.Enabled = False
             End If
             cbnews.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("News", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("News") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("News", StringComparer.OrdinalIgnoreCase) = True Then
                 modnews.Checked = True
             Else
                 Me.cbnews.SelectedItem = "Middle"
@@ -186,55 +185,54 @@ Partial Public Class App1
             ' Only the Position of the Defender menu is loaded here. Its submenu checkboxes take
             ' their state from SubCommands further down.
             Me.cbdefender.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell\WindowsDefender", True).GetValue("Position", "Middle")
-            ' The checkbox reflects only whether a subkey with exactly this name exists under
-            ' NameSpace. Contains on the returned name array compares case-sensitively, so the
-            ' casing here must match the stored key name even though the registry ignores case.
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{60632754-c523-4b62-b45c-4172da012619}") Then
+            ' The checkbox reflects only whether a subkey with this name exists under NameSpace.
+            ' Contains ignores case, as the registry does: Mono stores key names in lower case.
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{60632754-c523-4b62-b45c-4172da012619}", StringComparer.OrdinalIgnoreCase) Then
                 Useraccountsthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{2559a1f0-21d7-11d4-bdaf-00c04f60b9f0}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{2559a1f0-21d7-11d4-bdaf-00c04f60b9f0}", StringComparer.OrdinalIgnoreCase) Then
                 modernsearch.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{8E74D236-7F35-4720-B138-1FED0B85EA75}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{8E74D236-7F35-4720-B138-1FED0B85EA75}", StringComparer.OrdinalIgnoreCase) Then
                 onedrive.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{C555438B-3C23-4769-A71F-B6D3D9B6053A}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{C555438B-3C23-4769-A71F-B6D3D9B6053A}", StringComparer.OrdinalIgnoreCase) Then
                 displaythispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{3f6bc534-dfa1-4ab4-ae54-ef25a74e0107}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{3f6bc534-dfa1-4ab4-ae54-ef25a74e0107}", StringComparer.OrdinalIgnoreCase) Then
                 sysrestorethispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{BB64F8A7-BEE7-4E1A-AB8D-7D8273F7FDB6}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{BB64F8A7-BEE7-4E1A-AB8D-7D8273F7FDB6}", StringComparer.OrdinalIgnoreCase) Then
                 actioncenterthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{21EC2020-3AEA-1069-A2DD-08002B30309D}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{21EC2020-3AEA-1069-A2DD-08002B30309D}", StringComparer.OrdinalIgnoreCase) Then
                 controlpanelthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{ED834ED6-4B5A-4bfe-8F11-A626DCB6A921}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{ED834ED6-4B5A-4bfe-8F11-A626DCB6A921}", StringComparer.OrdinalIgnoreCase) Then
                 personalizationthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{36eef7db-88ad-4e81-ad49-0e313f0c35f8}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{36eef7db-88ad-4e81-ad49-0e313f0c35f8}", StringComparer.OrdinalIgnoreCase) Then
                 windowsupdatesthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{645FF040-5081-101B-9F08-00AA002F954E}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{645FF040-5081-101B-9F08-00AA002F954E}", StringComparer.OrdinalIgnoreCase) Then
                 recyclebinthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{7b81be6a-ce2b-4676-a29e-eb907a5126c5}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{7b81be6a-ce2b-4676-a29e-eb907a5126c5}", StringComparer.OrdinalIgnoreCase) Then
                 programsandfeaturesthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{C58C4893-3BE0-4B45-ABB5-A63E4B8C8651}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{C58C4893-3BE0-4B45-ABB5-A63E4B8C8651}", StringComparer.OrdinalIgnoreCase) Then
                 troubleshootingthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{6DFD7C5C-2451-11d3-A299-00C04F8EF6AF}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{6DFD7C5C-2451-11d3-A299-00C04F8EF6AF}", StringComparer.OrdinalIgnoreCase) Then
                 folderoptionsthispc.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{8E908FC9-BECC-40f6-915B-F4CA0E70D03D}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{8E908FC9-BECC-40f6-915B-F4CA0E70D03D}", StringComparer.OrdinalIgnoreCase) Then
                 networksharing.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{025A5937-A6BE-4686-A844-36FE4BEC8B6D}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{025A5937-A6BE-4686-A844-36FE4BEC8B6D}", StringComparer.OrdinalIgnoreCase) Then
                 poweroptions.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{BB06C0E4-D293-4f75-8A90-CB05B6477EEE}") Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("MyComputer").CreateSubKey("NameSpace").GetSubKeyNames.Contains("{BB06C0E4-D293-4f75-8A90-CB05B6477EEE}", StringComparer.OrdinalIgnoreCase) Then
                 systemthispc.Checked = True
             End If
 
@@ -279,140 +277,140 @@ Partial Public Class App1
             ' The restore point, God Mode and tool entries below use the same pattern as the app
             ' entries above: position first, then the existence check.
             Me.cbcreatecontext.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Create Restore Point", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Create Restore Point") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Create Restore Point", StringComparer.OrdinalIgnoreCase) = True Then
                 createrestorecontext.Checked = True
             Else
                 Me.cbcreatecontext.SelectedItem = "Middle"
                 Me.cbcreatecontext.Enabled = False
             End If
             Me.cbgodmode.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("God Mode", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("God Mode") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("God Mode", StringComparer.OrdinalIgnoreCase) = True Then
                 godmode.Checked = True
             Else
                 Me.cbgodmode.SelectedItem = "Middle"
                 Me.cbgodmode.Enabled = False
             End If
             Me.cbrestart.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Restart", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Restart") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Restart", StringComparer.OrdinalIgnoreCase) = True Then
                 restartdesktop.Checked = True
             Else
                 Me.cbrestart.SelectedItem = "Middle"
                 Me.cbrestart.Enabled = False
             End If
             Me.cbshutdown.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Shutdown", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Shutdown") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Shutdown", StringComparer.OrdinalIgnoreCase) = True Then
                 shutdowndesktop.Checked = True
             Else
                 Me.cbshutdown.SelectedItem = "Middle"
                 Me.cbshutdown.Enabled = False
             End If
             Me.cbclearclip.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Clear Clipboard", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Clear Clipboard") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Clear Clipboard", StringComparer.OrdinalIgnoreCase) = True Then
                 clearclipboard.Checked = True
             Else
                 Me.cbclearclip.SelectedItem = "Middle"
                 Me.cbclearclip.Enabled = False
             End If
             Me.cbwmp.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Windows Media Player", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Windows Media Player") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Windows Media Player", StringComparer.OrdinalIgnoreCase) = True Then
                 wmp.Checked = True
             Else
                 Me.cbwmp.SelectedItem = "Middle"
                 Me.cbwmp.Enabled = False
             End If
             Me.cbexplorer.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Windows Explorer", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Windows Explorer") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Windows Explorer", StringComparer.OrdinalIgnoreCase) = True Then
                 explorer.Checked = True
             Else
                 Me.cbexplorer.SelectedItem = "Middle"
                 Me.cbexplorer.Enabled = False
             End If
             Me.cbsystemrestore.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("System Restore", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("System Restore") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("System Restore", StringComparer.OrdinalIgnoreCase) = True Then
                 systemrestore.Checked = True
             Else
                 Me.cbsystemrestore.SelectedItem = "Middle"
                 Me.cbsystemrestore.Enabled = False
             End If
             Me.cbtaskmgr.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Task Manager", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Task Manager") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Task Manager", StringComparer.OrdinalIgnoreCase) = True Then
                 taskmgr.Checked = True
             Else
                 Me.cbtaskmgr.SelectedItem = "Middle"
                 Me.cbtaskmgr.Enabled = False
             End If
             Me.cbstickynotes.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Sticky Notes", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Sticky Notes") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Sticky Notes", StringComparer.OrdinalIgnoreCase) = True Then
                 stickynotes.Checked = True
             Else
                 Me.cbstickynotes.SelectedItem = "Middle"
                 Me.cbstickynotes.Enabled = False
             End If
             Me.cbsoundrecor.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Sound Recorder", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Sound Recorder") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Sound Recorder", StringComparer.OrdinalIgnoreCase) = True Then
                 soundrecorder.Checked = True
             Else
                 Me.cbsoundrecor.SelectedItem = "Middle"
                 Me.cbsoundrecor.Enabled = False
             End If
             Me.cbsnipping.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Snipping Tool", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Snipping Tool") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Snipping Tool", StringComparer.OrdinalIgnoreCase) = True Then
                 snipping.Checked = True
             Else
                 Me.cbsnipping.SelectedItem = "Middle"
                 Me.cbsnipping.Enabled = False
             End If
             Me.cbresmon.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Resource Monitor", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Resource Monitor") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Resource Monitor", StringComparer.OrdinalIgnoreCase) = True Then
                 resmon.Checked = True
             Else
                 Me.cbresmon.SelectedItem = "Middle"
                 Me.cbresmon.Enabled = False
             End If
             Me.cbremote.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Remote Desktop", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Remote Desktop") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Remote Desktop", StringComparer.OrdinalIgnoreCase) = True Then
                 remotedesktop.Checked = True
             Else
                 Me.cbremote.SelectedItem = "Middle"
                 Me.cbremote.Enabled = False
             End If
             Me.cbregedit.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Registry Editor", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Registry Editor") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Registry Editor", StringComparer.OrdinalIgnoreCase) = True Then
                 regedit.Checked = True
             Else
                 Me.cbregedit.SelectedItem = "Middle"
                 Me.cbregedit.Enabled = False
             End If
             Me.cbpowershell.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Powershell", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Powershell") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Powershell", StringComparer.OrdinalIgnoreCase) = True Then
                 powershell.Checked = True
             Else
                 Me.cbpowershell.SelectedItem = "Middle"
                 Me.cbpowershell.Enabled = False
             End If
             Me.cbpaint.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Paint", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Paint") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Paint", StringComparer.OrdinalIgnoreCase) = True Then
                 paint1.Checked = True
             Else
                 Me.cbpaint.SelectedItem = "Middle"
                 Me.cbpaint.Enabled = False
             End If
             Me.cbonscreen.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("On-Screen Keyboard", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("On-Screen Keyboard") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("On-Screen Keyboard", StringComparer.OrdinalIgnoreCase) = True Then
                 onscreen.Checked = True
             Else
                 Me.cbonscreen.SelectedItem = "Middle"
                 Me.cbonscreen.Enabled = False
             End If
             Me.cbnotepad.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Notepad", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Notepad") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Notepad", StringComparer.OrdinalIgnoreCase) = True Then
                 notepad.Checked = True
             Else
                 Me.cbnotepad.SelectedItem = "Middle"
                 Me.cbnotepad.Enabled = False
             End If
             Me.cbnarrator.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Narrator", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Narrator") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Narrator", StringComparer.OrdinalIgnoreCase) = True Then
                 narrator.Checked = True
             Else
                 Me.cbnarrator.SelectedItem = "Middle"
@@ -426,28 +424,28 @@ Partial Public Class App1
                 removeshortarrows.Text = "Remove Shortcut Arrows From Shortcut Icons"
             End If
             Me.cbmagnifier.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Magnifier", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Magnifier") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Magnifier", StringComparer.OrdinalIgnoreCase) = True Then
                 magnifier.Checked = True
             Else
                 Me.cbmagnifier.SelectedItem = "Middle"
                 Me.cbmagnifier.Enabled = False
             End If
             Me.cbie.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Internet Explorer", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Internet Explorer") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Internet Explorer", StringComparer.OrdinalIgnoreCase) = True Then
                 iecontext.Checked = True
             Else
                 Me.cbie.SelectedItem = "Middle"
                 Me.cbie.Enabled = False
             End If
             Me.cbcmd.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Command Prompt", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Command Prompt") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Command Prompt", StringComparer.OrdinalIgnoreCase) = True Then
                 Me.cmd.Checked = True
             Else
                 Me.cbcmd.SelectedItem = "Middle"
                 Me.cbcmd.Enabled = False
             End If
             Me.cbcalculator.SelectedItem = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("Calculator", True).GetValue("Position", "Middle")
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Calculator") = True Then
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).GetSubKeyNames.Contains("Calculator", StringComparer.OrdinalIgnoreCase) = True Then
                 calculator.Checked = True
             Else
                 Me.cbcalculator.SelectedItem = "Middle"
