@@ -176,6 +176,13 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
+    ''' Shows the notification display time in seconds, as Form1_Load does.
+    ''' </summary>
+    Private Sub notificationsdisplay_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles notificationsdisplay.Scroll
+        Label46.Text = notificationsdisplay.Value & " sec"
+    End Sub
+
+    ''' <summary>
     ''' Writes AUOptions as a DWORD under HKLM
     ''' SOFTWARE\Microsoft\Windows\CurrentVersion\WindowsUpdate\AutoUpdate, and the string "3" is
     ''' converted to that DWORD. OpenSubKey returns Nothing when a key does not exist, so a missing
