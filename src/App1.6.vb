@@ -519,4 +519,141 @@ Partial Public Class App1
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Puts every tweak control back to the state Form1_Load gives it when none of the values it
+    ''' reads is stored (the default of each of its GetValue calls). Nothing is written here;
+    ''' Button2_Click resets the taskbar sliders and asks for Apply.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        For Each box As CheckBox In {enableaccesstocamera, showstatusbar, autorestart, enablesmartscreen, dontreplacecmd, enableautoim, allowrunningexec,
+                                     checkexecsign, usesoftwarerendering, enablesomooth, enabledonottrac, warnonclosingmultiple, enabledetectionof,
+                                     notifywhendownloadcompletes, showcharms, switchbtwrecentapps, enablefirstsignin, useautoplayforall, hideinactiveicons,
+                                     showballoons, CheckBox4, addopencommand, showsignout}
+            box.Checked = True
+        Next
+        For Each box As CheckBox In {convertintoTiles, modreadinglist, modStore, modVideo, modCalender, modSports, modweather, modgames, modfinance,
+                                     modmusic, modmail, modpeople, modmaps, modtravel, modnews, showlock, showsleep, showhibernate, hideminimizebutton,
+                                     showmoreapps, hidepower, Useraccountsthispc, modernsearch, onedrive, displaythispc, sysrestorethispc, actioncenterthispc,
+                                     controlpanelthispc, personalizationthispc, windowsupdatesthispc, recyclebinthispc, programsandfeaturesthispc,
+                                     troubleshootingthispc, folderoptionsthispc, networksharing, poweroptions, systemthispc, wdopen, wdsettings, wdupdate,
+                                     wdquickscan, wdfullscan, disablewinscripthost, createrestorecontext, godmode, restartdesktop, shutdowndesktop,
+                                     clearclipboard, wmp, explorer, systemrestore, taskmgr, stickynotes, soundrecorder, snipping, resmon, remotedesktop,
+                                     regedit, powershell, paint1, onscreen, notepad, narrator, magnifier, iecontext, cmd, calculator, integratetodesktop,
+                                     delpagefile, disablewinupdate, disableprinterspool, disablesuperfe, removecomplete, disableautorestartaf,
+                                     disablewinupdates, enablecheckbox, restorelastopened, hideentire, disabledefaultadminand, setglobalnetworkoff,
+                                     enablentlm2, disablecad, turnonsmartscreenfilterstore, disablepasswordreveal, disablechangingstart, addcopyto, addmoveto,
+                                     addtakeownership, runonstartup, disableaddfeatures, disablelookfor, disabletoastnotify, enablecaret, enableverbose,
+                                     showdesktopback, listdesktopapps, showtheapps, gotodesktopinstead, disableyouhavenew, enabledom, showhttpserror,
+                                     disablescriptdebug, enablethirdparty, disablecompati, enablemenubar, disableaerosnap, enablesuggeste, disablefullrowsel,
+                                     disableswitching, enablevirtualization, enableadminapproval, launchfoldersina, lastactivewindow, disableaeroshake,
+                                     disablesmooth, hidepreviewpane, enableuserswitching, playstartanimation, speedupie, showtabsbelowaddress, usecleartype,
+                                     autohidetabbar, loadinfullscreen, disablescriptingofjava, disableactivescripting, clearcacheon, disablewinstore,
+                                     usethosepicswhich, sevenonbattery, enableslideshow, disablelockscr, Preventnetworkautodiscovery,
+                                     DisablerecentsharesinNetworkPlaces, HidecomputerfromtheBrowserlist, Restrictaccessoveranonymousconnections,
+                                     EnabletheNetworkAdapterOnboardProcessor, removebattery, turnoffautomatictermination, turnoffuser, disabledisplayper,
+                                     disableinfotipfor, increasepriorityof, disableprefetchser, disableencryptingfile, disablewinsoundrecorder, enabletilelock,
+                                     disablewinerrorreporting, disableautologon, disablesnapins, disableadminshares, disablehibernate,
+                                     disablewinsecuritycenterservice, disabletabletinout, disablewintime, turnoffsearchindexer, disabletheability,
+                                     disabletheabilityofshutdown, hideall, disablechangingwallpaper, disableuseraccountcontrol, dontshowlowdisk,
+                                     disableaccesstotaskbarcon, restrictaccesstotaskbarandstart, disablefolderoptionsmenu, disableexplorercontextmenu,
+                                     enableautocolorization, showwindowsversion, usesmalltaskbaricons, disableupdatinggroup, removeactioncenter,
+                                     disableautomaticfolderviewdis, alwaysunloaddlls, autoendnonrespon, restartshellauto, CheckBox1, CheckBox2, CheckBox3,
+                                     disableregedit, disabletskmngr, disablecontrlpanel, disablecmndprompt, disablewinkeyshortcuts, disablecolorandappear,
+                                     disablesysrestore, notifyarea, clockforever, space, network, volume, addscanwithdefender, disableaeropeek,
+                                     disableinternetcomm, disablewinmediacenter, disablewinmobilitycenter, removeshortc}
+            box.Checked = False
+        Next
+        ' With no desktop menu entry stored, each position shows "Middle" and stays disabled.
+        For Each position As ComboBox In {cbreadinglist, cbstore, cbvideo, cbcalender, cbsports, cbweather, cbgames, cbfinance, cbmusic, cbmail, cbpeople,
+                                          cbmaps, cbtravel, cbnews, cbcreatecontext, cbgodmode, cbrestart, cbshutdown, cbclearclip, cbwmp, cbexplorer,
+                                          cbsystemrestore, cbtaskmgr, cbstickynotes, cbsoundrecor, cbsnipping, cbresmon, cbremote, cbregedit, cbpowershell,
+                                          cbpaint, cbonscreen, cbnotepad, cbnarrator, cbmagnifier, cbie, cbcmd, cbcalculator}
+            position.SelectedItem = "Middle"
+            position.Enabled = False
+        Next
+        cbdefender.SelectedItem = "Middle"
+        onemb.Checked = True
+        ComboBox1.SelectedItem = "Automatically restart"
+        ComboBox2.Text = "Always Group"
+        ComboBox3.Text = "After Labels"
+        iconsize.Value = 50
+        currenticonsize.Text = iconsize.Value
+        notificationsdisplay.Value = 5
+        Label46.Text = notificationsdisplay.Value & " sec"
+        scrollbarwidth.Value = 255
+        firstbar.Value = 2000
+        secondbar.Value = 20000
+        thirdbar.Value = 5000
+        first.Text = firstbar.Value
+        second.Text = secondbar.Value
+        third.Text = thirdbar.Value
+        ' Each of these text boxes moves its slider through its TextChanged handler.
+        textlefttoright.Text = "0"
+        textrighttoleft.Text = "0"
+        textusernameslide.Text = "0"
+        textuserpicture.Text = "0"
+        slideshowdura.Value = 0
+        blinkingcursorwidth.Value = 1
+        cursorblinkingtime.Value = 530
+        changewindowpaddingsize.Text = "0"
+        dpiscale.Text = "96"
+        DomainUpDown2.Text = "10"
+        homepage.Text = "Error"
+        TextBox1.Text = ""
+        RichTextBox1.Text = ""
+        Button2_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Does what the button's label says. Remove points shortcut overlay icon 29 at the blank icon
+    ''' that Form1_Load copies to C:\ProgramData; Restore deletes that value again.
+    ''' </summary>
+    Private Sub removeshortarrows_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeshortarrows.Click
+        If removeshortarrows.Text = "Remove Shortcut Arrows From Shortcut Icons" Then
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("Shell Icons").SetValue("29", "C:\ProgramData\empty.ico", RegistryValueKind.String)
+            removeshortarrows.Text = "Restore Shortcut Arrows From Shortcut Icons"
+        Else
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("Shell Icons").DeleteValue("29", False)
+            removeshortarrows.Text = "Remove Shortcut Arrows From Shortcut Icons"
+        End If
+        NotifyIcon1.Visible = True
+        NotifyIcon1.ShowBalloonTip(5000, "You're done!", "You have successfully applied the tweaks!", ToolTipIcon.Info)
+    End Sub
+
+    ''' <summary>
+    ''' Writes the restore-point script and runs it, as the desktop menu's Create Restore Point
+    ''' entry does.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        IO.File.WriteAllText("C:\RestorePoint.vbs", My.Resources.TextFile1)
+        Shell("WScript C:\RestorePoint.vbs")
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Process.Start("UserAccountControlSettings.exe")
+    End Sub
+
+    ''' <summary>
+    ''' Opens a command prompt that runs the System File Checker and stays open to show its result.
+    ''' </summary>
+    Private Sub sfcscan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sfcscan.Click
+        Process.Start("cmd.exe", "/k sfc /scannow")
+    End Sub
+
+    ''' <summary>
+    ''' Restarts at once into the advanced startup options.
+    ''' </summary>
+    Private Sub recovery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles recovery.Click
+        Process.Start("shutdown.exe", "/r /o /f /t 00")
+    End Sub
+
+    ''' <summary>
+    ''' Clears the recent-items list that the shell keeps for the current user.
+    ''' </summary>
+    Private Sub clearrecentlistitems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearrecentlistitems.Click
+        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).DeleteSubKeyTree("RecentDocs", False)
+        NotifyIcon1.Visible = True
+        NotifyIcon1.ShowBalloonTip(5000, "You're done!", "You have successfully applied the tweaks!", ToolTipIcon.Info)
+    End Sub
+
 End Class
