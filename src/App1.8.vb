@@ -538,7 +538,6 @@ Partial Public Class App1
         Button4.Visible = True
         Button3.Visible = True
 
-
         ' All sidebar fonts are rebuilt from sidesysinfo's family and size. sidesysinfo is reset
         ' first, so every later line reads the same family and size, and only the style differs.
         sidesysinfo.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Regular)

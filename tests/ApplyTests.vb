@@ -2,16 +2,8 @@ Imports Microsoft.Win32
 
 Public Class ApplyTests
 
-    ''' <summary>
-    ''' Changes controls on the started program, clicks Apply and starts the program again on the
-    ''' same registry.
-    ''' </summary>
     Private Shared Function ApplyAndRestart(change As Action(Of App1)) As App1
-        Using form = StartProgram()
-            change(form)
-            Raise(form.Button1, "OnClick", EventArgs.Empty)
-        End Using
-        Return StartProgram()
+        Return Program.ApplyAndRestart(change, Function(program) program.Button1)
     End Function
 
     <Fact>

@@ -7,18 +7,6 @@ Public Class DesktopMenuTests
         Return Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell")
     End Function
 
-    ''' <summary>
-    ''' Changes controls on the started program, clicks the given apply button and starts the
-    ''' program again on the same registry.
-    ''' </summary>
-    Private Shared Function ApplyAndRestart(change As Action(Of App1), apply As Func(Of App1, Button)) As App1
-        Using form = StartProgram()
-            change(form)
-            Raise(apply(form), "OnClick", EventArgs.Empty)
-        End Using
-        Return StartProgram()
-    End Function
-
     <Fact>
     Public Sub DesktopMenuEntriesComeBackWithTheirPositions()
         ApplyAndRestart(Sub(program)

@@ -26,6 +26,18 @@ Friend Module Program
     End Function
 
     ''' <summary>
+    ''' Changes controls on the started program, clicks the given apply button and starts the
+    ''' program again on the same registry.
+    ''' </summary>
+    Function ApplyAndRestart(change As Action(Of App1), apply As Func(Of App1, Button)) As App1
+        Using form = StartProgram()
+            change(form)
+            Raise(apply(form), "OnClick", EventArgs.Empty)
+        End Using
+        Return StartProgram()
+    End Function
+
+    ''' <summary>
     ''' Raises a protected On... event method of a control, as a user's click or scroll does.
     ''' </summary>
     Sub Raise(control As Control, method As String, e As EventArgs)
