@@ -169,6 +169,13 @@ Partial Public Class App1
             If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).GetValue("StoreAppsOnTaskbar", 1) = 0 Then
                 hideminimizebutton.Checked = True
             End If
+            If My.Computer.Registry.ClassesRoot.OpenSubKey("*\Shell", True).GetSubKeyNames.Contains("WindowsDefender", StringComparer.OrdinalIgnoreCase) = True Then
+                addscanwithdefender.Checked = True
+            End If
+            ' Apply writes these four zero bytes when checked and 19 00 00 00 when not.
+            If CType(My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).GetValue("Link", New Byte() {&H19, 0, 0, 0}), Byte()).SequenceEqual(New Byte() {0, 0, 0, 0}) = True Then
+                removeshortc.Checked = True
+            End If
             If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\ImmersiveShell", True).CreateSubKey("Grid").GetValue("Layout_ShowMoreAPVApps", 0) = 1 Then
                 showmoreapps.Checked = True
             End If
@@ -804,6 +811,9 @@ Partial Public Class App1
             If My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization").GetValue("NoLockScreen", 0) = 1 Then
                 disablelockscr.Checked = True
             End If
+            If My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization").GetValue("NoChangingLockScreen", 0) = 1 Then
+                disablechanginglockscreenim.Checked = True
+            End If
             If My.Computer.Registry.LocalMachine.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("Advanced", True).GetValue("NoNetCrawling", 0) = 1 Then
                 Preventnetworkautodiscovery.Checked = True
             End If
@@ -841,6 +851,9 @@ Partial Public Class App1
                 disableprefetchser.Checked = True
             End If
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).CreateSubKey("MobilityCenter")
+            If My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("MobilityCenter", True).GetValue("NoMobilityCenter", 0) = 1 Then
+                disablewinmobilitycenter.Checked = True
+            End If
             ' Creates the SoundRecorder policy key so the Soundrec read below, which only uses
             ' OpenSubKey, can find it. This line must stay ahead of that read.
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).CreateSubKey("SoundRecorder")
@@ -862,6 +875,9 @@ Partial Public Class App1
             blinkingcursorwidth.Value = My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).GetValue("CaretWidth", 1)
             cursorblinkingtime.Value = My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).GetValue("CursorBlinkRate", 530)
             My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).CreateSubKey("WindowsMediaCenter")
+            If My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("WindowsMediaCenter", True).GetValue("MediaCenter", 0) = 1 Then
+                disablewinmediacenter.Checked = True
+            End If
             If My.Computer.Registry.LocalMachine.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).GetValue("NoChangeStartMenu", 0) = 1 Then
                 enabletilelock.Checked = True
             End If
@@ -872,6 +888,9 @@ Partial Public Class App1
                 disableautologon.Checked = True
             End If
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).CreateSubKey("InternetManagement")
+            If My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("InternetManagement", True).GetValue("RestrictCommunication", 0) = 1 Then
+                disableinternetcomm.Checked = True
+            End If
             ' Same ordering rule as above: MMC is created here so the next statement can open it.
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).CreateSubKey("MMC")
             If My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("MMC", True).GetValue("RestrictToPermittedSnapins", 0) = 1 Then
@@ -947,6 +966,9 @@ Partial Public Class App1
                 ComboBox2.Text = "Always Group"
             ElseIf My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("Advanced", True).GetValue("TaskbarGlomLevel", 0) = 1 Then
                 ComboBox2.Text = "Group When Taskbar Is Full"
+            End If
+            If My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("Advanced", True).GetValue("DisablePreviewDesktop", 0) = 1 Then
+                disableaeropeek.Checked = True
             End If
             If My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).GetValue("EnableAutoTray", 1) = 1 Then
                 hideinactiveicons.Checked = True

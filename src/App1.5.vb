@@ -709,6 +709,11 @@ Partial Public Class App1
         Else
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization").DeleteValue("NoLockScreen", False)
         End If
+        If disablechanginglockscreenim.Checked = True Then
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization").SetValue("NoChangingLockScreen", 1, Microsoft.Win32.RegistryValueKind.DWord)
+        Else
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization").DeleteValue("NoChangingLockScreen", False)
+        End If
         If Preventnetworkautodiscovery.Checked = True Then
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("Advanced", True).SetValue("NoNetCrawling", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else

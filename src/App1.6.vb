@@ -548,7 +548,7 @@ Partial Public Class App1
                                      disableswitching, enablevirtualization, enableadminapproval, launchfoldersina, lastactivewindow, disableaeroshake,
                                      disablesmooth, hidepreviewpane, enableuserswitching, playstartanimation, speedupie, showtabsbelowaddress, usecleartype,
                                      autohidetabbar, loadinfullscreen, disablescriptingofjava, disableactivescripting, clearcacheon, disablewinstore,
-                                     usethosepicswhich, sevenonbattery, enableslideshow, disablelockscr, Preventnetworkautodiscovery,
+                                     usethosepicswhich, sevenonbattery, enableslideshow, disablelockscr, disablechanginglockscreenim, Preventnetworkautodiscovery,
                                      DisablerecentsharesinNetworkPlaces, HidecomputerfromtheBrowserlist, Restrictaccessoveranonymousconnections,
                                      EnabletheNetworkAdapterOnboardProcessor, removebattery, turnoffautomatictermination, turnoffuser, disabledisplayper,
                                      disableinfotipfor, increasepriorityof, disableprefetchser, disableencryptingfile, disablewinsoundrecorder, enabletilelock,

@@ -13,11 +13,17 @@ Public Class ApplyTests
                                          program.hidepower.Checked = True
                                          program.enabletilelock.Checked = True
                                          program.enabledetectionof.Checked = False
+                                         For Each box In {program.disableaeropeek, program.removeshortc, program.disableinternetcomm, program.disablewinmediacenter,
+                                                          program.disablewinmobilitycenter, program.addscanwithdefender, program.disablechanginglockscreenim}
+                                             box.Checked = True
+                                         Next
                                      End Sub)
             Assert.True(form.enablecheckbox.Checked)
             Assert.True(form.hidepower.Checked)
             Assert.True(form.enabletilelock.Checked)
             Assert.False(form.enabledetectionof.Checked)
+            Assert.True(form.disableaeropeek.Checked And form.removeshortc.Checked And form.disableinternetcomm.Checked And form.disablewinmediacenter.Checked)
+            Assert.True(form.disablewinmobilitycenter.Checked And form.addscanwithdefender.Checked And form.disablechanginglockscreenim.Checked)
         End Using
         Assert.Equal(0, Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\ImmersiveShell\Launcher").GetValue("Launcher_ShowPowerButtonOnStartScreen"))
     End Sub

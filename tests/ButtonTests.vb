@@ -33,6 +33,7 @@ Public Class ButtonTests
         Using form = StartProgram()
             form.enableaccesstocamera.Checked = False
             form.disablewinupdate.Checked = True
+            form.disablechanginglockscreenim.Checked = True
             form.eightmb.Checked = True
             form.godmode.Checked = True
             form.cbgodmode.SelectedItem = "Top"
@@ -45,7 +46,7 @@ Public Class ButtonTests
             Raise(form.Button4, "OnClick", EventArgs.Empty)
             Assert.Equal(before, Dump(Registry.CurrentUser).Concat(Dump(Registry.LocalMachine)).Concat(Dump(Registry.ClassesRoot)).ToList())
             Assert.True(form.enableaccesstocamera.Checked)
-            Assert.False(form.disablewinupdate.Checked)
+            Assert.False(form.disablewinupdate.Checked Or form.disablechanginglockscreenim.Checked)
             Assert.True(form.onemb.Checked And Not form.eightmb.Checked)
             Assert.False(form.godmode.Checked Or form.cbgodmode.Enabled)
             Assert.Equal("Middle", form.cbgodmode.SelectedItem)
