@@ -1084,9 +1084,7 @@ Partial Public Class App1
             My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).SetValue("NoWinKeys", "1", Microsoft.Win32.RegistryValueKind.DWord)
 
         Else
-            ' The casing differs from the checked branch. Registry value names are
-            ' case-insensitive, so this is the same NoWinKeys value.
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).SetValue("NoWinkeys", "0", Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).SetValue("NoWinKeys", "0", Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If disablecolorandappear.Checked = True Then
             My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("System", True).SetValue("NoDispAppearancePage", 1, Microsoft.Win32.RegistryValueKind.DWord)

@@ -29,12 +29,18 @@ Public Class ApplyTests
     End Sub
 
     <Fact>
-    Public Sub DesktopBackgroundOnStartCanBeSetAndCleared()
-        Using form = ApplyAndRestart(Sub(program) program.showdesktopback.Checked = True)
-            Assert.True(form.showdesktopback.Checked)
+    Public Sub DesktopBackgroundOnStartAndWinKeysCanBeSetAndCleared()
+        Using form = ApplyAndRestart(Sub(program)
+                                         program.showdesktopback.Checked = True
+                                         program.disablewinkeyshortcuts.Checked = True
+                                     End Sub)
+            Assert.True(form.showdesktopback.Checked And form.disablewinkeyshortcuts.Checked)
         End Using
-        Using form = ApplyAndRestart(Sub(program) program.showdesktopback.Checked = False)
-            Assert.False(form.showdesktopback.Checked)
+        Using form = ApplyAndRestart(Sub(program)
+                                         program.showdesktopback.Checked = False
+                                         program.disablewinkeyshortcuts.Checked = False
+                                     End Sub)
+            Assert.False(form.showdesktopback.Checked Or form.disablewinkeyshortcuts.Checked)
         End Using
     End Sub
 
