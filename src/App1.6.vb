@@ -521,8 +521,9 @@ Partial Public Class App1
 
     ''' <summary>
     ''' Puts every tweak control back to the state Form1_Load gives it when none of the values it
-    ''' reads is stored (the default of each of its GetValue calls). Nothing is written here;
-    ''' Button2_Click resets the taskbar sliders and asks for Apply.
+    ''' reads is stored (the default of each of its GetValue calls), but for the home page, which
+    ''' it leaves as it is. Nothing is written here; Button2_Click resets the taskbar sliders and
+    ''' asks for Apply.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         For Each box As CheckBox In {enableaccesstocamera, showstatusbar, autorestart, enablesmartscreen, dontreplacecmd, enableautoim, allowrunningexec,
@@ -598,7 +599,6 @@ Partial Public Class App1
         changewindowpaddingsize.Text = "0"
         dpiscale.Text = "96"
         DomainUpDown2.Text = "10"
-        homepage.Text = "Error"
         TextBox1.Text = ""
         RichTextBox1.Text = ""
         Button2_Click(sender, e)

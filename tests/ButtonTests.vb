@@ -40,6 +40,7 @@ Public Class ButtonTests
             form.firstbar.Value = 9000
             form.textlefttoright.Text = "300"
             form.TextBox1.Text = "Notice"
+            form.homepage.Text = "https://home.example/"
             form.ComboBox2.Text = "Never Group"
             form.minthumbnail.Value = 100
             Dim before = Dump(Registry.CurrentUser).Concat(Dump(Registry.LocalMachine)).Concat(Dump(Registry.ClassesRoot)).ToList()
@@ -54,6 +55,7 @@ Public Class ButtonTests
             Assert.Equal("2000", form.first.Text)
             Assert.Equal(0, form.lefttoright.Value)
             Assert.Equal("", form.TextBox1.Text)
+            Assert.Equal("https://home.example/", form.homepage.Text)
             Assert.Equal("Always Group", form.ComboBox2.Text)
             Assert.Equal(200, form.minthumbnail.Value)
         End Using
