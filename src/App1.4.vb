@@ -911,7 +911,7 @@ Partial Public Class App1
             If My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).OpenSubKey("W32Time", True).GetValue("Start", 2) = 4 Then
                 disablewintime.Checked = True
             End If
-            If My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).OpenSubKey("WSearch", True).GetValue("WSearch", 2) = 4 Then
+            If My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).OpenSubKey("WSearch", True).GetValue("Start", 2) = 4 Then
                 turnoffsearchindexer.Checked = True
             End If
             If My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).GetValue("StartMenuLogOff", 0) = 1 Then

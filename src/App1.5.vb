@@ -880,9 +880,9 @@ Partial Public Class App1
             My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).OpenSubKey("W32Time", True).SetValue("Start", 2, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If turnoffsearchindexer.Checked = True Then
-            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).OpenSubKey("WSearch", True).SetValue("WSearch", 4, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).OpenSubKey("WSearch", True).SetValue("Start", 4, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).OpenSubKey("WSearch", True).SetValue("WSearch", 2, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Services", True).OpenSubKey("WSearch", True).SetValue("Start", 2, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
         If disabletheability.Checked = True Then

@@ -46,10 +46,14 @@ Public Class ApplyTests
 
     <Fact>
     Public Sub ServiceStartTypeComesBack()
-        Using form = ApplyAndRestart(Sub(program) program.disablewinupdate.Checked = True)
-            Assert.True(form.disablewinupdate.Checked)
+        Using form = ApplyAndRestart(Sub(program)
+                                         program.disablewinupdate.Checked = True
+                                         program.turnoffsearchindexer.Checked = True
+                                     End Sub)
+            Assert.True(form.disablewinupdate.Checked And form.turnoffsearchindexer.Checked)
         End Using
         Assert.Equal(4, Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\wuauserv").GetValue("Start"))
+        Assert.Equal(4, Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services\WSearch").GetValue("Start"))
     End Sub
 
     <Fact>
