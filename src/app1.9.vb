@@ -33,9 +33,8 @@ Partial Public Class App1
 			' entry instead of duplicating it.
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Reading List").CreateSubKey("Command").SetValue("", "explorer.exe windowsreadinglist://", Microsoft.Win32.RegistryValueKind.String)
 
-			' A position must be selected whenever the box is checked. If SelectedItem is Nothing,
-			' ToString throws and the remaining entries are never written.
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Reading List").SetValue("Position", cbreadinglist.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			' With no position selected the entry is added without one, as on the desktop menu page.
+			If cbreadinglist.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Reading List").SetValue("Position", cbreadinglist.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			' Passing False means a missing key is not an error, so unchecking an entry that was
@@ -47,7 +46,7 @@ Partial Public Class App1
 		If modStore.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Store").CreateSubKey("Command").SetValue("", "explorer.exe ms-windows-store://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Store").SetValue("Position", cbstore.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbstore.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Store").SetValue("Position", cbstore.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Store", False)
@@ -57,7 +56,7 @@ Partial Public Class App1
 		If modVideo.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Video").CreateSubKey("Command").SetValue("", "explorer.exe microsoftvideo://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Video").SetValue("Position", cbvideo.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbvideo.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Video").SetValue("Position", cbvideo.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Video", False)
@@ -69,7 +68,7 @@ Partial Public Class App1
 			' stay spelled the same in both places.
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Calender").CreateSubKey("Command").SetValue("", "explorer.exe wlcalendar://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Calender").SetValue("Position", cbcalender.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbcalender.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Calender").SetValue("Position", cbcalender.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Calender", False)
@@ -79,7 +78,7 @@ Partial Public Class App1
 		If modSports.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Sports").CreateSubKey("Command").SetValue("", "explorer.exe bingsports://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Sports").SetValue("Position", cbsports.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbsports.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Sports").SetValue("Position", cbsports.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Sports", False)
@@ -89,7 +88,7 @@ Partial Public Class App1
 		If modweather.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Weather").CreateSubKey("Command").SetValue("", "explorer.exe bingweather://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Weather").SetValue("Position", cbweather.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbweather.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Weather").SetValue("Position", cbweather.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Weather", False)
@@ -99,7 +98,7 @@ Partial Public Class App1
 		If modgames.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Games").CreateSubKey("Command").SetValue("", "explorer.exe xboxgames://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Games").SetValue("Position", cbgames.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbgames.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Games").SetValue("Position", cbgames.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Games", False)
@@ -109,7 +108,7 @@ Partial Public Class App1
 		If modfinance.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Finance").CreateSubKey("Command").SetValue("", "explorer.exe bingfinance://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Finance").SetValue("Position", cbfinance.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbfinance.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Finance").SetValue("Position", cbfinance.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Finance", False)
@@ -119,7 +118,7 @@ Partial Public Class App1
 		If modmusic.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Music").CreateSubKey("Command").SetValue("", "explorer.exe microsoftmusic://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Music").SetValue("Position", cbmusic.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbmusic.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Music").SetValue("Position", cbmusic.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Music", False)
@@ -129,7 +128,7 @@ Partial Public Class App1
 		If modmail.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Mail").CreateSubKey("Command").SetValue("", "explorer.exe ms-mail://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Mail").SetValue("Position", cbmail.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbmail.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Mail").SetValue("Position", cbmail.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Mail", False)
@@ -139,7 +138,7 @@ Partial Public Class App1
 		If modpeople.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("People").CreateSubKey("Command").SetValue("", "explorer.exe wlpeople://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("People").SetValue("Position", cbpeople.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbpeople.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("People").SetValue("Position", cbpeople.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("People", False)
@@ -149,7 +148,7 @@ Partial Public Class App1
 		If modmaps.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Maps").CreateSubKey("Command").SetValue("", "explorer.exe bingmaps://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Maps").SetValue("Position", cbmaps.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbmaps.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Maps").SetValue("Position", cbmaps.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Maps", False)
@@ -159,7 +158,7 @@ Partial Public Class App1
 		If modtravel.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Travel").CreateSubKey("Command").SetValue("", "explorer.exe bingtravel://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Travel").SetValue("Position", cbtravel.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbtravel.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Travel").SetValue("Position", cbtravel.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Travel", False)
@@ -169,7 +168,7 @@ Partial Public Class App1
 		If modnews.Checked = True Then
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("News").CreateSubKey("Command").SetValue("", "explorer.exe bingnews://", Microsoft.Win32.RegistryValueKind.String)
 
-			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("News").SetValue("Position", cbnews.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+			If cbnews.SelectedItem IsNot Nothing Then My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("News").SetValue("Position", cbnews.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
 		Else
 
 			My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("News", False)

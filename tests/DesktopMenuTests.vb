@@ -76,6 +76,8 @@ Public Class DesktopMenuTests
     <Fact>
     Public Sub ModernAppEntriesAndDesktopIconsComeBack()
         ApplyAndRestart(Sub(program)
+                            program.modreadinglist.Checked = True
+                            program.cbreadinglist.SelectedIndex = -1
                             program.modgames.Checked = True
                             program.cbgames.SelectedItem = "Top"
                             program.modnews.Checked = True
@@ -83,7 +85,7 @@ Public Class DesktopMenuTests
                             program.iconsize.Value = 64
                         End Sub, Function(program) program.modernclick).Dispose()
         Using form = ApplyAndRestart(Sub(program) program.modnews.Checked = False, Function(program) program.modernclick)
-            Assert.True(form.modgames.Checked)
+            Assert.True(form.modreadinglist.Checked And form.modgames.Checked)
             Assert.Equal("Top", form.cbgames.SelectedItem)
             Assert.False(form.modnews.Checked)
             Assert.True(form.convertintoTiles.Checked)
