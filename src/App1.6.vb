@@ -488,28 +488,29 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' The text is converted to Integer implicitly. Empty or non-numeric text throws
-    ''' InvalidCastException, and a number outside the slider's Minimum and Maximum throws
-    ''' ArgumentOutOfRangeException. Any keystroke that leaves the box in such a state, such as
-    ''' clearing it, reaches this line.
+    ''' Moves the slider to the number typed in the box. While the text is empty, not a whole
+    ''' number or outside the slider's Minimum and Maximum, as it is partway through typing, the
+    ''' slider stays where it is.
     ''' </summary>
-    Private Sub textlefttoright_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textlefttoright.TextChanged
-        lefttoright.Value = textlefttoright.Text
+    Private Sub MoveSlider(slider As TrackBar, text As String)
+        Dim value As Integer
+        If Integer.TryParse(text, value) AndAlso value >= slider.Minimum AndAlso value <= slider.Maximum Then slider.Value = value
     End Sub
 
-    ''' <summary>
-    ''' The same conversion and range rules apply as for textlefttoright.
-    ''' </summary>
+    Private Sub textlefttoright_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textlefttoright.TextChanged
+        MoveSlider(lefttoright, textlefttoright.Text)
+    End Sub
+
     Private Sub textrighttoleft_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textrighttoleft.TextChanged
-        righttoleft1.Value = textrighttoleft.Text
+        MoveSlider(righttoleft1, textrighttoleft.Text)
     End Sub
 
     Private Sub textusernameslide_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textusernameslide.TextChanged
-        usernameslide.Value = textusernameslide.Text
+        MoveSlider(usernameslide, textusernameslide.Text)
     End Sub
 
     Private Sub textuserpicture_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles textuserpicture.TextChanged
-        userpictureslide.Value = textuserpicture.Text
+        MoveSlider(userpictureslide, textuserpicture.Text)
     End Sub
 
     ''' <summary>

@@ -62,6 +62,10 @@ Public Class TaskbarTests
         Using form = StartProgram()
             form.textusernameslide.Text = "40"
             Assert.Equal(40, form.usernameslide.Value)
+            For Each typed In {"", "4x", "5001"}
+                form.textusernameslide.Text = typed
+            Next
+            Assert.Equal(40, form.usernameslide.Value)
         End Using
     End Sub
 
