@@ -40,10 +40,10 @@ Partial Public Class App1
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).DeleteSubKeyTree("Create Restore Point", False)
         End If
 
-        ' This runs only when at least one Defender item is checked. OpenSubKey never creates a
-        ' key, so Position is set only on a WindowsDefender key that already exists at this point.
+        ' This runs only when at least one Defender item is checked. CreateSubKey makes the
+        ' WindowsDefender key on the first apply, so its Position is set then too.
         If (wdopen.Checked = True) Or (wdsettings.Checked = True) Or (wdupdate.Checked = True) Or (wdquickscan.Checked = True) Or (wdfullscan.Checked = True) Then
-            My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell\WindowsDefender", True).SetValue("Position", cbdefender.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("Position", cbdefender.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If godmode.Checked = True Then
@@ -130,10 +130,10 @@ Partial Public Class App1
             End If
         Else
             ' Removal first strips ";WD-Open" to cover any position after the first, then strips
-            ' the bare name to cover the first position. From "WD-Open;WD-Update" the second
-            ' replace leaves ";WD-Update".
+            ' the bare name to cover the first position, and the separator it leaves in front. From
+            ' "WD-Open;WD-Update" the second step leaves "WD-Update".
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-Open", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Open", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Open", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If wdsettings.Checked = True Then
@@ -162,7 +162,7 @@ Partial Public Class App1
             ' This follows the same two-step removal order as WD-Open. The ";name" form goes first
             ' so that no leftover separator is stranded between the other names.
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-Settings", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Settings", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Settings", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If wdupdate.Checked = True Then
@@ -185,7 +185,7 @@ Partial Public Class App1
             End If
         Else
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-Update", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Update", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Update", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If wdquickscan.Checked = True Then
@@ -208,7 +208,7 @@ Partial Public Class App1
             End If
         Else
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-QuickScan", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-QuickScan", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-QuickScan", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If wdfullscan.Checked = True Then
@@ -231,12 +231,11 @@ Partial Public Class App1
             End If
         Else
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-FullScan", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-FullScan", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-FullScan", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
-        ' When exactly one item is checked, SubCommands is overwritten with that single name. This
-        ' discards any leading separator left by the removals above, so ";WD-Update" becomes
-        ' "WD-Update". These blocks are mutually exclusive, so at most one of them runs.
+        ' When exactly one item is checked, SubCommands is overwritten with that single name.
+        ' These blocks are mutually exclusive, so at most one of them runs.
         If wdopen.Checked = True And wdsettings.Checked = False And wdupdate.Checked = False And wdquickscan.Checked = False And wdfullscan.Checked = False Then
             WDkey2.SetValue("SubCommands", ("WD-Open"), Microsoft.Win32.RegistryValueKind.String)
         End If
