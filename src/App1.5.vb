@@ -8,12 +8,13 @@ Partial Public Class App1
    ''' </summary>
    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' This handler stays in force for the whole method, so any statement that throws is
-        ' skipped and the next one runs. Three things commonly throw here. OpenSubKey returns
-        ' Nothing for a missing key, and the chained call then fails. Writes under LocalMachine or
-        ' ClassesRoot are refused without elevation. Text that cannot become a number fails
-        ' conversion. In each case the setting is silently left as it was, and the success balloon
-        ' at the end still appears.
-        On Error Resume Next
+        ' noted and skipped and the next one runs. Three things commonly throw here. OpenSubKey
+        ' returns Nothing for a missing key, and the chained call then fails. Writes under
+        ' LocalMachine or ClassesRoot are refused without elevation. Text that cannot become a
+        ' number fails conversion. In each case the setting is left as it was, and the balloon at
+        ' the end says that some tweaks were not applied.
+        Dim skipped As Boolean
+        On Error GoTo Skip
         ' begin
 
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey("Ultimate Windows Tweaker").SetValue("Applied", 1)
@@ -111,21 +112,21 @@ Partial Public Class App1
         End If
         If integratetodesktop.Checked = True Then
 
-            On Error Resume Next 'this is to avoid it to screw up when creating something in the registry.
+            On Error GoTo Skip 'this is to avoid it to screw up when creating something in the registry.
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground", True).OpenSubKey("Shell", True).CreateSubKey("Ultimate Windows Tweaker").SetValue("Icon", Application.ExecutablePath, Microsoft.Win32.RegistryValueKind.String)
-            On Error Resume Next 'this is to avoid it to screw up when creating something in the registry.
+            On Error GoTo Skip 'this is to avoid it to screw up when creating something in the registry.
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground", True).OpenSubKey("Shell", True).CreateSubKey("Ultimate Windows Tweaker").CreateSubKey("command").SetValue("", Application.ExecutablePath, Microsoft.Win32.RegistryValueKind.String)
             ''backup
-            On Error Resume Next 'this is to avoid it to screw up when creating something in the registry.
+            On Error GoTo Skip 'this is to avoid it to screw up when creating something in the registry.
             ' The app records the desktop-menu choice in its own key as the string "1" or "0",
             ' written in both branches.
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey("Ultimate Windows Tweaker").SetValue("context", "1")
         Else
-            On Error Resume Next
-            ' This overload throws if the key is missing, and the handler then skips on to the
-            ' next statement.
-            My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground", True).OpenSubKey("Shell", True).DeleteSubKeyTree("Ultimate Windows Tweaker")
-            On Error Resume Next
+            On Error GoTo Skip
+            ' Passing False makes a missing key no error, so unchecking an entry that was never
+            ' added is no failure.
+            My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground", True).OpenSubKey("Shell", True).DeleteSubKeyTree("Ultimate Windows Tweaker", False)
+            On Error GoTo Skip
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey("Ultimate Windows Tweaker").SetValue("context", "0")
         End If
         Dim HexString As String, s As String, HexBytes As Byte()
@@ -1255,7 +1256,22 @@ Partial Public Class App1
             If NotifyIcon1.Visible = False Then
                 NotifyIcon1.Visible = True
             End If
-            ' 5000 is the requested display time in milliseconds.
+            ShowAppliedBalloon(skipped)
+        End If
+        Exit Sub
+Skip:
+        skipped = True
+        Resume Next
+    End Sub
+
+    ''' <summary>
+    ''' Ends an apply with a balloon: that the tweaks were applied, or, when a step failed and was
+    ''' skipped, that some were not. 5000 is the requested display time in milliseconds.
+    ''' </summary>
+    Private Sub ShowAppliedBalloon(skipped As Boolean)
+        If skipped Then
+            NotifyIcon1.ShowBalloonTip(5000, "Not all tweaks were applied", "Some tweaks could not be applied. Check your entries and run the program as administrator, then click Apply again.", ToolTipIcon.Warning)
+        Else
             NotifyIcon1.ShowBalloonTip(5000, "You're done!", "You have successfully applied the tweaks!", ToolTipIcon.Info)
         End If
     End Sub

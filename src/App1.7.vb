@@ -18,7 +18,8 @@ Partial Public Class App1
     Private Sub contextmenuapply_Click(sender As Object, e As EventArgs) Handles contextmenuapply.Click
         ' Any statement that fails is skipped and the next one runs. This covers a key OpenSubKey
         ' cannot find, a write denied to HKCR or HKLM, and a combo box with nothing selected.
-        ' Every later block still runs, and so does the closing notification.
+        ' Every later block still runs, and so does the closing notification, which tells from Err
+        ' whether a statement failed.
         On Error Resume Next
         If createrestorecontext.Checked = True Then
             ' Each line reopens the Shell key as writable. CreateSubKey opens the verb key if it
@@ -131,8 +132,8 @@ Partial Public Class App1
         Else
             ' Removal first strips ";WD-Open" to cover any position after the first, then strips
             ' the bare name to cover the first position, and the separator it leaves in front. From
-            ' "WD-Open;WD-Update" the second step leaves "WD-Update".
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-Open", ""), Microsoft.Win32.RegistryValueKind.String)
+            ' "WD-Open;WD-Update" the second step leaves "WD-Update". A missing value counts as "".
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-Open", ""), Microsoft.Win32.RegistryValueKind.String)
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Open", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
@@ -161,7 +162,7 @@ Partial Public Class App1
         Else
             ' This follows the same two-step removal order as WD-Open. The ";name" form goes first
             ' so that no leftover separator is stranded between the other names.
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-Settings", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-Settings", ""), Microsoft.Win32.RegistryValueKind.String)
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Settings", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
@@ -184,7 +185,7 @@ Partial Public Class App1
                 End If
             End If
         Else
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-Update", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-Update", ""), Microsoft.Win32.RegistryValueKind.String)
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Update", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
@@ -207,7 +208,7 @@ Partial Public Class App1
                 End If
             End If
         Else
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-QuickScan", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-QuickScan", ""), Microsoft.Win32.RegistryValueKind.String)
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-QuickScan", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
@@ -230,7 +231,7 @@ Partial Public Class App1
                 End If
             End If
         Else
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace(";WD-FullScan", ""), Microsoft.Win32.RegistryValueKind.String)
+            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-FullScan", ""), Microsoft.Win32.RegistryValueKind.String)
             WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-FullScan", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
@@ -421,9 +422,8 @@ Partial Public Class App1
         ' The tray icon has to be visible before a balloon can show. This line runs after every
         ' step, whether or not each write succeeded, because errors above are skipped.
         NotifyIcon1.Visible = True
-        ' 5000 is the requested display time in milliseconds. The message text does not reflect
-        ' whether any step failed.
-        NotifyIcon1.ShowBalloonTip(5000, "You're done!", "You have successfully applied the tweaks!", System.Windows.Forms.ToolTipIcon.Info)
+        ' Err still holds the last error that was skipped, if there was one.
+        ShowAppliedBalloon(Err.Number <> 0)
     End Sub
 
 End Class

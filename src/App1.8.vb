@@ -256,7 +256,8 @@ Partial Public Class App1
     ''' </summary>
     Private Sub thispcapply_Click(sender As Object, e As EventArgs) Handles thispcapply.Click
         ' If a statement fails, execution moves on to the next statement. A failing item therefore
-        ' does not stop the remaining items, and the tray notice at the end is reached either way.
+        ' does not stop the remaining items, and the tray notice at the end is reached either way
+        ' and tells from Err whether an item failed.
         On Error Resume Next
 
         ' CreateSubKey opens a key that already exists, so applying a checked item twice leaves
@@ -434,10 +435,9 @@ Partial Public Class App1
         ' visible first.
         NotifyIcon1.Visible = True
 
-        ' The timeout is in milliseconds (5000 = 5 seconds), and the operating system may apply
-        ' its own display time. This message appears after every run, whatever happened to the
-        ' individual registry writes above.
-        NotifyIcon1.ShowBalloonTip(5000, "You're done!", "You have successfully applied the tweaks!", ToolTipIcon.Info)
+        ' The operating system may apply its own display time. Err still holds the last error
+        ' that was skipped, if there was one.
+        ShowAppliedBalloon(Err.Number <> 0)
 
     End Sub
 

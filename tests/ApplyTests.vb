@@ -101,6 +101,18 @@ Public Class ApplyTests
     End Sub
 
     <Fact>
+    Public Sub ApplyTellsWhetherEveryTweakWasApplied()
+        Using form = StartProgram()
+            form.autorestart.Checked = False
+            Raise(form.Button1, "OnClick", EventArgs.Empty)
+            Assert.Equal("You have successfully applied the tweaks!", BalloonText())
+            form.changewindowpaddingsize.Text = "wide"
+            Raise(form.Button1, "OnClick", EventArgs.Empty)
+            Assert.StartsWith("Some tweaks could not be applied.", BalloonText())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HibernationIsTurnedOffThroughPowercfg()
         ApplyAndRestart(Sub(program) program.disablehibernate.Checked = True).Dispose()
         Assert.True(StubsReported("powercfg -h off"))

@@ -34,6 +34,7 @@ Public Class DesktopMenuTests
             form.paint1.Checked = True
             form.cbpaint.SelectedItem = "Bottom"
             Raise(form.contextmenuapply, "OnClick", EventArgs.Empty)
+            Assert.StartsWith("Some tweaks could not be applied.", BalloonText())
         End Using
         Assert.Equal("Notepad.exe", Shell().OpenSubKey("Notepad\Command").GetValue(""))
         Assert.Null(Shell().OpenSubKey("Notepad").GetValue("Position"))
@@ -45,7 +46,9 @@ Public Class DesktopMenuTests
         Using form = StartProgram()
             form.wdopen.Checked = True
             form.wdupdate.Checked = True
+            form.cbdefender.SelectedItem = "Top"
             Raise(form.contextmenuapply, "OnClick", EventArgs.Empty)
+            Assert.Equal("You have successfully applied the tweaks!", BalloonText())
             Assert.Equal("WD-Open;WD-Update", Shell().OpenSubKey("WindowsDefender").GetValue("SubCommands"))
             Assert.NotNull(Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell\WD-Update\command"))
             form.wdopen.Checked = False
@@ -70,6 +73,16 @@ Public Class DesktopMenuTests
             Assert.True(form.onedrive.Checked)
             Assert.True(form.controlpanelthispc.Checked)
             Assert.False(form.recyclebinthispc.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThisPcFolderThatCannotBeRemovedIsReported()
+        Registry.LocalMachine.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\MyComputer\NameSpace\{6DFD7C5C-2451-11d3-A299-00C04F8EF6AF}\DefaultIcon")
+        Using form = StartProgram()
+            form.folderoptionsthispc.Checked = False
+            Raise(form.thispcapply, "OnClick", EventArgs.Empty)
+            Assert.StartsWith("Some tweaks could not be applied.", BalloonText())
         End Using
     End Sub
 

@@ -59,6 +59,14 @@ Friend Module Program
     End Sub
 
     ''' <summary>
+    ''' The text of the newest balloon that the program's tray icon shows; under Mono a balloon is
+    ''' a form of its own.
+    ''' </summary>
+    Function BalloonText() As String
+        Return Application.OpenForms.Cast(Of Form)().Last(Function(form) form.GetType().Name = "BalloonWindow").Text
+    End Function
+
+    ''' <summary>
     ''' Waits up to five seconds for the stand-in programs' log to hold the line.
     ''' </summary>
     Function StubsReported(line As String) As Boolean
