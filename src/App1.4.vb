@@ -1065,11 +1065,11 @@ Partial Public Class App1
                 Me.systype.Text = "32-bit"
             End If
             ' TotalPhysicalMemory is in bytes. Dividing by 1024^2 gives megabytes, and the
-            ' gigabyte figure divides those megabytes by 1000. So 8589934592 bytes shows as "8192
+            ' gigabyte figure divides those megabytes by 1024. So 8589934592 bytes shows as "8192
             ' MB/8 GB" and 4294967296 bytes as "4096 MB/4 GB".
-            ram.Text = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1024 ^ 2, 0) & " MB/" & Math.Round(My.Computer.Info.TotalPhysicalMemory / (1024 ^ 2 * 1000), 0) & " GB"
+            ram.Text = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1024 ^ 2, 0) & " MB/" & Math.Round(My.Computer.Info.TotalPhysicalMemory / 1024 ^ 3, 0) & " GB"
             username.Text = Environment.UserName
-            Compname.Text = Environment.UserDomainName
+            Compname.Text = Environment.MachineName
             ' The default is the string "0", compared numerically with 1, so an absent value
             ' leaves the box unchecked. The next two checks behave the same way.
             If My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Policies").CreateSubKey("System").GetValue("DisplayLastLogonInfo", "0") = 1 Then
