@@ -123,8 +123,8 @@ Partial Public Class App1
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey("Ultimate Windows Tweaker").SetValue("context", "1")
         Else
             On Error GoTo Skip
-            ' Passing False makes a missing key no error, so unchecking an entry that was never
-            ' added is no failure.
+            ' Passing False means a missing key raises no error, so unchecking an entry that was
+            ' never added does not count as a failure.
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground", True).OpenSubKey("Shell", True).DeleteSubKeyTree("Ultimate Windows Tweaker", False)
             On Error GoTo Skip
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey("Ultimate Windows Tweaker").SetValue("context", "0")
