@@ -487,11 +487,10 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' This runs on TabControl1.Selected, not on a click, so it applies however a tab becomes
-    ''' selected. Button1 is hidden on the two pages whose captions match below and shown on every
-    ''' other page.
+    ''' This applies however a tab becomes selected. Button1 is hidden on the two pages whose
+    ''' captions match below and shown on every other page.
     ''' </summary>
-    Private Sub contextThisPc_Click(sender As Object, e As EventArgs) Handles TabControl1.Selected
+    Private Sub TabControl1_Selected(sender As Object, e As EventArgs) Handles TabControl1.Selected
 
         ' Pages are matched by their visible caption, not by the TabPage object. Renaming either
         ' tab's Text stops Button1 from being hidden there.
@@ -532,7 +531,7 @@ Partial Public Class App1
     ''' Switches the page area to this sidebar section. It shows Button3 to Button5, hides Button1,
     ''' bolds only this link and leaves exactly three tab pages in TabControl1.
     ''' </summary>
-    Private Sub sideunnamed_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles sideunnamed.LinkClicked
+    Private Sub sidecontextmenu_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles sidecontextmenu.LinkClicked
 
         Button5.Visible = True
         Button4.Visible = True
@@ -550,7 +549,7 @@ Partial Public Class App1
         sideabout.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Regular)
         ' The bold link marks the section currently shown. Every other sidebar link is set to
         ' Regular above, so at most one link is bold after this runs.
-        sideunnamed.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Bold)
+        sidecontextmenu.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Bold)
 
         ' Every known page is removed before adding, so the result does not depend on which
         ' section was shown before. Removing a page that is not currently in the collection has no

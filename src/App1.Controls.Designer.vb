@@ -415,7 +415,7 @@ Partial Class App1
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents LinkLabel7 As System.Windows.Forms.LinkLabel
     Friend WithEvents ModernApps As System.Windows.Forms.TabPage
-    Friend WithEvents sideunnamed As System.Windows.Forms.LinkLabel
+    Friend WithEvents sidecontextmenu As System.Windows.Forms.LinkLabel
     Friend WithEvents modnews As System.Windows.Forms.CheckBox
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents cbnews As System.Windows.Forms.ComboBox

@@ -456,7 +456,7 @@ Partial Class App1
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.sideadditional = New System.Windows.Forms.LinkLabel()
-        Me.sideunnamed = New System.Windows.Forms.LinkLabel()
+        Me.sidecontextmenu = New System.Windows.Forms.LinkLabel()
         Me.sideabout = New System.Windows.Forms.LinkLabel()
         Me.sideie = New System.Windows.Forms.LinkLabel()
         Me.sidesecurity = New System.Windows.Forms.LinkLabel()

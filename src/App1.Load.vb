@@ -11,7 +11,7 @@ Partial Public Class App1
     ''' created when absent and the icon copy. Controls whose value cannot be read keep their
     ''' designer state.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub App1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' These are substring tests on the operating system's full name. Any name containing "XP",
         ' "Vista" or the digit 7 stops the program here.
         If My.Computer.Info.OSFullName.Contains("XP") = True Or My.Computer.Info.OSFullName.Contains("Vista") = True Or My.Computer.Info.OSFullName.Contains("7") = True Then
@@ -613,7 +613,7 @@ Partial Public Class App1
             Me.sideuser.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Regular)
             Me.sideperformance.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Regular)
             Me.sidesecurity.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Regular)
-            Me.sideunnamed.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Regular)
+            Me.sidecontextmenu.Font = New Font(Me.sidesysinfo.Font.FontFamily, Me.sidesysinfo.Font.Size, FontStyle.Regular)
             If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer", True).CreateSubKey("CaretBrowsing").GetValue("EnableOnStartup", 0) = 1 Then
                 enablecaret.Checked = True
             End If

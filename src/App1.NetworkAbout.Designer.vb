@@ -633,7 +633,7 @@ Partial Class App1
         Me.SplitContainer1.Panel1.Controls.Add(Me.PictureBox3)
         Me.SplitContainer1.Panel1.Controls.Add(Me.Label21)
         Me.SplitContainer1.Panel1.Controls.Add(Me.sideadditional)
-        Me.SplitContainer1.Panel1.Controls.Add(Me.sideunnamed)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.sidecontextmenu)
         Me.SplitContainer1.Panel1.Controls.Add(Me.sideabout)
         Me.SplitContainer1.Panel1.Controls.Add(Me.sideie)
         Me.SplitContainer1.Panel1.Controls.Add(Me.sidesecurity)
@@ -680,19 +680,19 @@ Partial Class App1
         Me.sideadditional.TabIndex = 0
         Me.sideadditional.TabStop = True
         Me.sideadditional.Text = "Additional"
-        Me.sideunnamed.ActiveLinkColor = System.Drawing.Color.White
-        Me.sideunnamed.AutoSize = True
-        Me.sideunnamed.BackColor = System.Drawing.Color.Transparent
-        Me.sideunnamed.Font = New System.Drawing.Font("Segoe UI Symbol", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.sideunnamed.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
-        Me.sideunnamed.LinkColor = System.Drawing.Color.White
-        Me.sideunnamed.Location = New System.Drawing.Point(20, 253)
-        Me.sideunnamed.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.sideunnamed.Name = "sideunnamed"
-        Me.sideunnamed.Size = New System.Drawing.Size(123, 25)
-        Me.sideunnamed.TabIndex = 0
-        Me.sideunnamed.TabStop = True
-        Me.sideunnamed.Text = "Context Menu"
+        Me.sidecontextmenu.ActiveLinkColor = System.Drawing.Color.White
+        Me.sidecontextmenu.AutoSize = True
+        Me.sidecontextmenu.BackColor = System.Drawing.Color.Transparent
+        Me.sidecontextmenu.Font = New System.Drawing.Font("Segoe UI Symbol", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.sidecontextmenu.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
+        Me.sidecontextmenu.LinkColor = System.Drawing.Color.White
+        Me.sidecontextmenu.Location = New System.Drawing.Point(20, 253)
+        Me.sidecontextmenu.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.sidecontextmenu.Name = "sidecontextmenu"
+        Me.sidecontextmenu.Size = New System.Drawing.Size(123, 25)
+        Me.sidecontextmenu.TabIndex = 0
+        Me.sidecontextmenu.TabStop = True
+        Me.sidecontextmenu.Text = "Context Menu"
         Me.sideabout.ActiveLinkColor = System.Drawing.Color.White
         Me.sideabout.AutoSize = True
         Me.sideabout.BackColor = System.Drawing.Color.Transparent

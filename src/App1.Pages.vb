@@ -131,31 +131,31 @@ Partial Public Class App1
     ''' slide1, topmargin with slide2, bottommargin with slide3, leftmargin with slide4, rightmargin
     ''' with slide5, maxthumbnail with slide11 and delaytime with val.
     ''' </summary>
-    Private Sub TrackBar11_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minthumbnail.Scroll
+    Private Sub minthumbnail_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minthumbnail.Scroll
         slide1.Text = minthumbnail.Value
     End Sub
 
-    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles topmargin.Scroll
+    Private Sub topmargin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles topmargin.Scroll
         slide2.Text = topmargin.Value
     End Sub
 
-    Private Sub TrackBar3_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bottommargin.Scroll
+    Private Sub bottommargin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bottommargin.Scroll
         slide3.Text = bottommargin.Value
     End Sub
 
-    Private Sub TrackBar4_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles leftmargin.Scroll
+    Private Sub leftmargin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles leftmargin.Scroll
         slide4.Text = leftmargin.Value
     End Sub
 
-    Private Sub TrackBar5_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rightmargin.Scroll
+    Private Sub rightmargin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rightmargin.Scroll
         slide5.Text = rightmargin.Value
     End Sub
 
-    Private Sub TrackBar7_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maxthumbnail.Scroll
+    Private Sub maxthumbnail_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maxthumbnail.Scroll
         slide11.Text = maxthumbnail.Value
     End Sub
 
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delaytime.Scroll
+    Private Sub delaytime_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delaytime.Scroll
         val.Text = delaytime.Value
     End Sub
 
@@ -176,7 +176,7 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' Shows the notification display time in seconds, as Form1_Load does.
+    ''' Shows the notification display time in seconds, as App1_Load does.
     ''' </summary>
     Private Sub notificationsdisplay_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles notificationsdisplay.Scroll
         Label46.Text = notificationsdisplay.Value & " sec"
@@ -215,7 +215,7 @@ Partial Public Class App1
         sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecontextmenu.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
 
         ' Removing a page that is not in the collection does nothing, so all pages can be removed
         ' without checking which ones are shown.
@@ -256,7 +256,7 @@ Partial Public Class App1
         sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecontextmenu.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         TabControl1.TabPages.Remove(SysInfo)
         TabControl1.TabPages.Remove(UserAccounts)
         TabControl1.TabPages.Remove(Taskbar1)
@@ -297,7 +297,7 @@ Partial Public Class App1
         sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecontextmenu.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         TabControl1.TabPages.Remove(SysInfo)
         TabControl1.TabPages.Remove(UserAccounts)
         TabControl1.TabPages.Remove(Taskbar1)
@@ -330,7 +330,7 @@ Partial Public Class App1
         sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecontextmenu.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         TabControl1.TabPages.Remove(SysInfo)
         TabControl1.TabPages.Remove(UserAccounts)
         TabControl1.TabPages.Remove(Taskbar1)
@@ -363,7 +363,7 @@ Partial Public Class App1
         sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecontextmenu.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         TabControl1.TabPages.Remove(SysInfo)
         TabControl1.TabPages.Remove(UserAccounts)
         TabControl1.TabPages.Remove(Taskbar1)
@@ -383,7 +383,7 @@ Partial Public Class App1
         TabControl1.TabPages.Add(Security)
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideadditional.LinkClicked
+    Private Sub sideadditional_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideadditional.LinkClicked
         Button5.Visible = True
         Button4.Visible = True
         Button3.Visible = True
@@ -396,7 +396,7 @@ Partial Public Class App1
         sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
         sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecontextmenu.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         TabControl1.TabPages.Remove(SysInfo)
         TabControl1.TabPages.Remove(UserAccounts)
         TabControl1.TabPages.Remove(Taskbar1)
@@ -434,7 +434,7 @@ Partial Public Class App1
     End Sub
 
 
-    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideie.LinkClicked
+    Private Sub sideie_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles sideie.LinkClicked
         Button5.Visible = True
         Button4.Visible = True
         Button3.Visible = True
@@ -447,7 +447,7 @@ Partial Public Class App1
         sideadditional.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         sideie.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Bold)
         sideabout.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
-        sideunnamed.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
+        sidecontextmenu.Font = New System.Drawing.Font(sidesysinfo.Font.FontFamily, sidesysinfo.Font.Size, FontStyle.Regular)
         TabControl1.TabPages.Remove(SysInfo)
         TabControl1.TabPages.Remove(UserAccounts)
         TabControl1.TabPages.Remove(Taskbar1)
@@ -521,7 +521,7 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' Puts every tweak control back to the state Form1_Load gives it when none of the values it
+    ''' Puts every tweak control back to the state App1_Load gives it when none of the values it
     ''' reads is stored (the default of each of its GetValue calls), but for the home page, which
     ''' it leaves as it is. Nothing is written here; Button2_Click resets the taskbar sliders and
     ''' asks for Apply.
@@ -607,7 +607,7 @@ Partial Public Class App1
 
     ''' <summary>
     ''' Does what the button's label says. Remove points shortcut overlay icon 29 at the blank icon
-    ''' that Form1_Load copies to C:\ProgramData; Restore deletes that value again.
+    ''' that App1_Load copies to C:\ProgramData; Restore deletes that value again.
     ''' </summary>
     Private Sub removeshortarrows_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeshortarrows.Click
         If removeshortarrows.Text = "Remove Shortcut Arrows From Shortcut Icons" Then

@@ -12,7 +12,7 @@ Friend Module Program
 
     ''' <summary>
     ''' Creates the main form through My.Application's OnCreateMainForm and shows it, which runs
-    ''' Form1_Load against the scratch Windows.
+    ''' App1_Load against the scratch Windows.
     ''' </summary>
     Function StartProgram() As App1
         ' The runner moves to the tests' folder; the program runs where its C: drive is.

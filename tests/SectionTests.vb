@@ -12,7 +12,7 @@ Public Class SectionTests
     Public Sub EachSideLinkShowsItsOwnPagesAndApplyWhereItBelongs()
         Using form = StartProgram()
             Assert.False(form.Button1.Visible)
-            Click(form.sideunnamed)
+            Click(form.sidecontextmenu)
             Assert.Equal({form.ModernApps, form.DesktopContextMenu, form.FileExplorer2}, Pages(form))
             Assert.False(form.Button1.Visible)
             form.TabControl1.SelectedTab = form.FileExplorer2
