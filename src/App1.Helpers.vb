@@ -13,7 +13,6 @@ Partial Public Class App1
             If MsgBox("Since you have applied tweaks, we recommend that you restart your computer." & Environment.NewLine & Environment.NewLine & "Do you want to restart now?", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = vbYes Then
                 Dim item As Object
                 Dim Service As Object
-                Dim result As Single
 
                 ' The Shutdown privilege is requested in the moniker because Win32Shutdown needs
                 ' it to restart the machine.
@@ -21,7 +20,7 @@ Partial Public Class App1
                 For Each item In Service.InstancesOf("Win32_OperatingSystem")
                     ' Flag 6 combines reboot (2) and force (4), so open programs are closed
                     ' without asking.
-                    result = item.Win32Shutdown(6, 0)
+                    item.Win32Shutdown(6, 0)
                 Next
             End If
         End If
@@ -30,18 +29,14 @@ Partial Public Class App1
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey("Ultimate Windows Tweaker").SetValue("Applied", 0)
     End Sub
 
-    Private Sub WEI1()
-        Dim xns As XNamespace, elements As XName
-        xns = XNamespace.Get("")
-        elements = xns.GetName("WinSPR")
-        Dim SystemScorepath As XName = xns.GetName("SystemScore")
+    Private Sub ShowExperienceIndex()
         ' Each matching file overwrites the label, so the last file listed wins; with no match the
         ' label is left unchanged.
         For Each currentFile As String In IO.Directory.GetFiles("C:\Windows\Performance\WinSAT\DataStore\", "*Formal.Assessment (Initial).WinSAT.xml", SearchOption.TopDirectoryOnly)
             Try
-                Dim ndoc As XDocument = XDocument.Load(currentFile, LoadOptions.SetBaseUri)
-                Dim Version = (From el In ndoc.Descendants(SystemScorepath) Select el.Value).FirstOrDefault
-                wei.Text = Version & " Windows Experience Index"
+                Dim assessment As XDocument = XDocument.Load(currentFile, LoadOptions.SetBaseUri)
+                Dim systemScore = (From el In assessment.Descendants("SystemScore") Select el.Value).FirstOrDefault
+                wei.Text = systemScore & " Windows Experience Index"
             Catch ex As Exception
                 wei.Text = "Not Available"
             End Try
@@ -49,22 +44,18 @@ Partial Public Class App1
     End Sub
 
 
-    Private Sub Binaria()
-        Dim Key As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
-        Dim SubKey As String = "UserPreferencesMask"
-        Dim myvalue As Byte() = My.Computer.Registry.GetValue(Key, SubKey, Nothing)
+    Private Sub ClearAnimationBit()
+        Dim mask As Byte() = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", Nothing)
         ' Clears only bit 1 of the fifth byte, e.g. &H12 becomes &H10; the value must exist and
         ' hold at least five bytes.
-        myvalue(4) = myvalue(4) And Not &H2
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", myvalue)
+        mask(4) = mask(4) And Not &H2
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", mask)
     End Sub
-    Private Sub Binaria1()
-        Dim Key As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
-        Dim SubKey As String = "UserPreferencesMask"
-        Dim myvalue As Byte() = My.Computer.Registry.GetValue(Key, SubKey, Nothing)
+    Private Sub SetAnimationBit()
+        Dim mask As Byte() = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", Nothing)
         ' Sets only that bit, e.g. &H10 becomes &H12.
-        myvalue(4) = myvalue(4) Or &H2
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", myvalue)
+        mask(4) = mask(4) Or &H2
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", mask)
     End Sub
 
 

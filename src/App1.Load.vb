@@ -20,16 +20,16 @@ Partial Public Class App1
             MsgBox("This program doesn't support this operating system! For Windows 7 and Vista, please use UWT 2.2!", MsgBoxStyle.Critical)
             End
         Else
-            ' WEI1 runs before Resume Next takes effect, so an exception it throws is not
-            ' suppressed by this procedure.
-            WEI1()
+            ' ShowExperienceIndex runs before Resume Next takes effect, so an exception it throws
+            ' is not suppressed by this procedure.
+            ShowExperienceIndex()
             ' ProductVersion comes from the assembly's version attributes.
             Label10.Text = "Ultimate Windows Tweaker " & Application.ProductVersion
             ' From here on every failing statement is skipped and execution carries on with the
             ' next one. A missing key, a denied registry write or a value a control rejects
             ' therefore leaves that control in its designer state instead of stopping the load.
-            ' The version check and WEI1 run before this line, so exceptions there are not
-            ' suppressed.
+            ' The version check and ShowExperienceIndex run before this line, so exceptions there
+            ' are not suppressed.
             On Error Resume Next
             ' Makes sure the program's own settings key exists. The context and autorestart reads
             ' below also go through CreateSubKey on it.

@@ -337,17 +337,17 @@ Partial Public Class App1
 	''' and back in instead.
 	''' </summary>
 	Private Sub disableAnimations_Click(sender As Object, e As EventArgs) Handles disableAnimations.Click
-		Binaria()
+		ClearAnimationBit()
 		' Set unconditionally because a hidden icon would not show the balloon.
 		NotifyIcon1.Visible = True
 		NotifyIcon1.ShowBalloonTip(10000, "Success!", "To see changes, you need to sign out your account and then sign in.", ToolTipIcon.Info)
 	End Sub
 
 	''' <summary>
-	''' Same flow as disableAnimations_Click, using Binaria1 in place of Binaria.
+	''' Same flow as disableAnimations_Click, using SetAnimationBit in place of ClearAnimationBit.
 	''' </summary>
 	Private Sub enableAnimations_Click(sender As Object, e As EventArgs) Handles enableAnimations.Click
-		Binaria1()
+		SetAnimationBit()
 		NotifyIcon1.Visible = True
 		NotifyIcon1.ShowBalloonTip(10000, "Success!", "To see changes, you need to sign out your account and then sign in.", ToolTipIcon.Info)
 	End Sub
