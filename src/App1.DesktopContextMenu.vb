@@ -88,11 +88,11 @@ Partial Public Class App1
         ' makes sure WindowsDefender exists, and the default "" stands in for a missing value.
         ' Every Contains test below checks this snapshot, not the value as it changes during this
         ' run.
-        Dim substring As String = CType(My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").GetValue("SubCommands", ""), String)
+        Dim subCommands As String = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").GetValue("SubCommands", "")
 
         ' This is a writable handle to the same key, which exists because of the line above. All
         ' changes to SubCommands go through it.
-        Dim WDkey2 As Microsoft.Win32.RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("WindowsDefender", True)
+        Dim defenderKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("WindowsDefender", True)
 
         If wdopen.Checked = True Then
             ' The submenu verbs are registered by name under the HKLM CommandStore, so the desktop
@@ -117,24 +117,24 @@ Partial Public Class App1
 
             ' A name is appended only if the snapshot does not already hold it, so applying again
             ' does not list the item twice.
-            If substring.Contains("WD-Open") = True Then
+            If subCommands.Contains("WD-Open") = True Then
 
             Else
                 ' This reads the live value, including names appended earlier in this run. An
                 ' empty list takes the bare name, and anything else gets ";name" added. For
                 ' example, adding Settings to "WD-Open" gives "WD-Open;WD-Settings".
-                If WDkey2.GetValue("SubCommands") = "" Then
-                    WDkey2.SetValue("SubCommands", ("WD-Open"), Microsoft.Win32.RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", ("WD-Open"), Microsoft.Win32.RegistryValueKind.String)
                 Else
-                    WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands") & (";WD-Open"), Microsoft.Win32.RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & (";WD-Open"), Microsoft.Win32.RegistryValueKind.String)
                 End If
             End If
         Else
             ' Removal first strips ";WD-Open" to cover any position after the first, then strips
             ' the bare name to cover the first position, and the separator it leaves in front. From
             ' "WD-Open;WD-Update" the second step leaves "WD-Update". A missing value counts as "".
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-Open", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Open", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands", "").ToString.Replace(";WD-Open", ""), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-Open", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If wdsettings.Checked = True Then
@@ -150,20 +150,20 @@ Partial Public Class App1
 
             ' This uses the same snapshot test as WD-Open. Because the names do not overlap, a
             ' substring match cannot confuse one item with another.
-            If substring.Contains("WD-Settings") = True Then
+            If subCommands.Contains("WD-Settings") = True Then
 
             Else
-                If WDkey2.GetValue("SubCommands") = "" Then
-                    WDkey2.SetValue("SubCommands", ("WD-Settings"), Microsoft.Win32.RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", ("WD-Settings"), Microsoft.Win32.RegistryValueKind.String)
                 Else
-                    WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands") & (";WD-Settings"), Microsoft.Win32.RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & (";WD-Settings"), Microsoft.Win32.RegistryValueKind.String)
                 End If
             End If
         Else
             ' This follows the same two-step removal order as WD-Open. The ";name" form goes first
             ' so that no leftover separator is stranded between the other names.
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-Settings", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Settings", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands", "").ToString.Replace(";WD-Settings", ""), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-Settings", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If wdupdate.Checked = True Then
@@ -175,18 +175,18 @@ Partial Public Class App1
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("MUIVerb", ("Windows Defender"), Microsoft.Win32.RegistryValueKind.String)
 
-            If substring.Contains("WD-Update") = True Then
+            If subCommands.Contains("WD-Update") = True Then
 
             Else
-                If WDkey2.GetValue("SubCommands") = "" Then
-                    WDkey2.SetValue("SubCommands", ("WD-Update"), Microsoft.Win32.RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", ("WD-Update"), Microsoft.Win32.RegistryValueKind.String)
                 Else
-                    WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands") & (";WD-Update"), Microsoft.Win32.RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & (";WD-Update"), Microsoft.Win32.RegistryValueKind.String)
                 End If
             End If
         Else
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-Update", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-Update", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands", "").ToString.Replace(";WD-Update", ""), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-Update", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If wdquickscan.Checked = True Then
@@ -198,18 +198,18 @@ Partial Public Class App1
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("MUIVerb", ("Windows Defender"), Microsoft.Win32.RegistryValueKind.String)
 
-            If substring.Contains("WD-QuickScan") = True Then
+            If subCommands.Contains("WD-QuickScan") = True Then
 
             Else
-                If WDkey2.GetValue("SubCommands") = "" Then
-                    WDkey2.SetValue("SubCommands", ("WD-QuickScan"), Microsoft.Win32.RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", ("WD-QuickScan"), Microsoft.Win32.RegistryValueKind.String)
                 Else
-                    WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands") & (";WD-QuickScan"), Microsoft.Win32.RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & (";WD-QuickScan"), Microsoft.Win32.RegistryValueKind.String)
                 End If
             End If
         Else
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-QuickScan", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-QuickScan", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands", "").ToString.Replace(";WD-QuickScan", ""), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-QuickScan", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If wdfullscan.Checked = True Then
@@ -221,36 +221,36 @@ Partial Public Class App1
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("MUIVerb", ("Windows Defender"), Microsoft.Win32.RegistryValueKind.String)
 
-            If substring.Contains("WD-FullScan") = True Then
+            If subCommands.Contains("WD-FullScan") = True Then
 
             Else
-                If WDkey2.GetValue("SubCommands") = "" Then
-                    WDkey2.SetValue("SubCommands", ("WD-FullScan"), Microsoft.Win32.RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", ("WD-FullScan"), Microsoft.Win32.RegistryValueKind.String)
                 Else
-                    WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands") & (";WD-FullScan"), Microsoft.Win32.RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & (";WD-FullScan"), Microsoft.Win32.RegistryValueKind.String)
                 End If
             End If
         Else
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands", "").ToString.Replace(";WD-FullScan", ""), Microsoft.Win32.RegistryValueKind.String)
-            WDkey2.SetValue("SubCommands", WDkey2.GetValue("SubCommands").ToString.Replace("WD-FullScan", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands", "").ToString.Replace(";WD-FullScan", ""), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-FullScan", "").TrimStart(";"c), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         ' When exactly one item is checked, SubCommands is overwritten with that single name.
         ' These blocks are mutually exclusive, so at most one of them runs.
         If wdopen.Checked = True And wdsettings.Checked = False And wdupdate.Checked = False And wdquickscan.Checked = False And wdfullscan.Checked = False Then
-            WDkey2.SetValue("SubCommands", ("WD-Open"), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", ("WD-Open"), Microsoft.Win32.RegistryValueKind.String)
         End If
         If wdopen.Checked = False And wdsettings.Checked = False And wdupdate.Checked = True And wdquickscan.Checked = False And wdfullscan.Checked = False Then
-            WDkey2.SetValue("SubCommands", ("WD-Update"), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", ("WD-Update"), Microsoft.Win32.RegistryValueKind.String)
         End If
         If wdopen.Checked = False And wdsettings.Checked = True And wdupdate.Checked = False And wdquickscan.Checked = False And wdfullscan.Checked = False Then
-            WDkey2.SetValue("SubCommands", ("WD-Settings"), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", ("WD-Settings"), Microsoft.Win32.RegistryValueKind.String)
         End If
         If wdopen.Checked = False And wdsettings.Checked = False And wdupdate.Checked = False And wdquickscan.Checked = True And wdfullscan.Checked = False Then
-            WDkey2.SetValue("SubCommands", ("WD-QuickScan"), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", ("WD-QuickScan"), Microsoft.Win32.RegistryValueKind.String)
         End If
         If wdopen.Checked = False And wdsettings.Checked = False And wdupdate.Checked = False And wdquickscan.Checked = False And wdfullscan.Checked = True Then
-            WDkey2.SetValue("SubCommands", ("WD-FullScan"), Microsoft.Win32.RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", ("WD-FullScan"), Microsoft.Win32.RegistryValueKind.String)
         End If
 
         ' With nothing checked, the whole WindowsDefender key is deleted, including the copy that

@@ -244,34 +244,34 @@ Partial Public Class App1
             End If
 
             ' The Defender key is opened once and reused for the five checks below. If it is
-            ' missing, extended4 is Nothing, and the SubCommands read further down then clears all
+            ' missing, defenderKey is Nothing, and the SubCommands read further down then clears all
             ' five.
-            Dim extended4 As RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("WindowsDefender", True)
-            Dim stringValue As String
+            Dim defenderKey As RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).OpenSubKey("WindowsDefender", True)
+            Dim subCommands As String
             ' All five checks are substring tests on the same SubCommands text, so neither their
             ' order nor the separator matters. For example, "WD-Open;WD-Update" checks only wdopen
             ' and wdupdate.
-            If extended4.GetValue("SubCommands", "").ToString().Contains("WD-Open") Then
+            If defenderKey.GetValue("SubCommands", "").ToString().Contains("WD-Open") Then
                 wdopen.Checked = True
             End If
-            If extended4.GetValue("SubCommands", "").ToString().Contains("WD-Settings") Then
+            If defenderKey.GetValue("SubCommands", "").ToString().Contains("WD-Settings") Then
                 wdsettings.Checked = True
             End If
-            If extended4.GetValue("SubCommands", "").ToString().Contains("WD-Update") Then
+            If defenderKey.GetValue("SubCommands", "").ToString().Contains("WD-Update") Then
                 wdupdate.Checked = True
             End If
-            If extended4.GetValue("SubCommands", "").ToString().Contains("WD-QuickScan") Then
+            If defenderKey.GetValue("SubCommands", "").ToString().Contains("WD-QuickScan") Then
                 wdquickscan.Checked = True
             End If
-            If extended4.GetValue("SubCommands", "").ToString().Contains("WD-FullScan") Then
+            If defenderKey.GetValue("SubCommands", "").ToString().Contains("WD-FullScan") Then
                 wdfullscan.Checked = True
             End If
-            ' If this read fails, stringValue keeps its initial Nothing, and in Visual Basic
+            ' If this read fails, subCommands keeps its initial Nothing, and in Visual Basic
             ' Nothing compares equal to "". So an empty SubCommands value and a missing
             ' WindowsDefender key both clear the five checkboxes set just above.
-            stringValue = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell\WindowsDefender", True).GetValue("SubCommands", "")
+            subCommands = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell\WindowsDefender", True).GetValue("SubCommands", "")
 
-            If (stringValue = "") Then
+            If (subCommands = "") Then
                 wdopen.Checked = False
                 wdsettings.Checked = False
                 wdupdate.Checked = False
