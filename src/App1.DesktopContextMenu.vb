@@ -142,7 +142,7 @@ Partial Public Class App1
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Settings").SetValue("HasLUAShield", "", Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Settings").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
             ' The path is quoted because it contains a space and an argument follows it.
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Settings").CreateSubKey("command").SetValue("", "" & ("""" & "C:\Program Files\Windows Defender\MSASCui.exe" & """" & " -Settings"), Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Settings").CreateSubKey("command").SetValue("", """C:\Program Files\Windows Defender\MSASCui.exe"" -Settings", Microsoft.Win32.RegistryValueKind.String)
 
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender")
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
@@ -169,7 +169,7 @@ Partial Public Class App1
         If wdupdate.Checked = True Then
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Update").SetValue("", ("Update"), Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Update").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Update").CreateSubKey("command").SetValue("", ("" & """" & "C:\Program Files\Windows Defender\MSASCui.exe" & """" & " -Update"), Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Update").CreateSubKey("command").SetValue("", """C:\Program Files\Windows Defender\MSASCui.exe"" -Update", Microsoft.Win32.RegistryValueKind.String)
 
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender")
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
@@ -192,7 +192,7 @@ Partial Public Class App1
         If wdquickscan.Checked = True Then
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-QuickScan").SetValue("", ("Quick Scan"), Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-QuickScan").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-QuickScan").CreateSubKey("command").SetValue("", ("" & """" & "C:\Program Files\Windows Defender\MSASCui.exe" & """" & " -QuickScan"), Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-QuickScan").CreateSubKey("command").SetValue("", """C:\Program Files\Windows Defender\MSASCui.exe"" -QuickScan", Microsoft.Win32.RegistryValueKind.String)
 
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender")
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
@@ -215,7 +215,7 @@ Partial Public Class App1
         If wdfullscan.Checked = True Then
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-FullScan").SetValue("", ("Full Scan"), Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-FullScan").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-FullScan").CreateSubKey("command").SetValue("", ("" & """" & "C:\Program Files\Windows Defender\MSASCui.exe" & """" & " -FullScan"), Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-FullScan").CreateSubKey("command").SetValue("", """C:\Program Files\Windows Defender\MSASCui.exe"" -FullScan", Microsoft.Win32.RegistryValueKind.String)
 
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender")
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("WindowsDefender").SetValue("Icon", ("%ProgramFiles%\Windows Defender\EppManifest.dll"), Microsoft.Win32.RegistryValueKind.String)
