@@ -129,29 +129,24 @@ Partial Public Class App1
             On Error GoTo Skip
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).CreateSubKey("Ultimate Windows Tweaker").SetValue("context", "0")
         End If
-        Dim HexString As String, s As String, HexBytes As Byte()
-        Dim HexString2 As String, s2 As String, HexBytes2 As Byte()
-        Dim I, abcd As Integer
-        Dim B, Byt1 As Byte
+        Dim HexString As String, HexBytes As Byte()
+        Dim HexString2 As String, HexBytes2 As Byte()
+        Dim I, J As Integer
         HexString = "00000000"
         ReDim HexBytes(HexString.Length \ 2 - 1)
         For I = 0 To HexString.Length - 3 Step 2
-            s = HexString.Substring(I, 2)
             ' Each two-character slice is read as one hex byte, e.g. "0f" parses to 15. A non-hex
             ' pair throws and is skipped by the handler, leaving that byte at zero.
-            B = Byte.Parse(s, System.Globalization.NumberStyles.AllowHexSpecifier)
-            HexBytes(I \ 2) = B
+            HexBytes(I \ 2) = Byte.Parse(HexString.Substring(I, 2), System.Globalization.NumberStyles.AllowHexSpecifier)
         Next I
 
         HexString2 = "19000000"
         ' Length \ 2 - 1 = 3, so the array has 4 bytes. The same loop bound applies, so the last
         ' pair is never parsed and that byte stays zero.
         ReDim HexBytes2(HexString2.Length \ 2 - 1)
-        For abcd = 0 To HexString2.Length - 3 Step 2
-            s2 = HexString2.Substring(abcd, 2)
-            Byt1 = Byte.Parse(s2, System.Globalization.NumberStyles.AllowHexSpecifier)
-            HexBytes2(abcd \ 2) = Byt1
-        Next abcd
+        For J = 0 To HexString2.Length - 3 Step 2
+            HexBytes2(J \ 2) = Byte.Parse(HexString2.Substring(J, 2), System.Globalization.NumberStyles.AllowHexSpecifier)
+        Next J
 
         If removeshortc.Checked = True Then
             ' The checked state writes the bytes parsed from HexString, the unchecked state those
@@ -566,7 +561,6 @@ Partial Public Class App1
             My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("FullRowSelect", 1, Microsoft.Win32.RegistryValueKind.DWord)
 
         End If
-        Dim sid As String = "CLSID\{031E4825-7B94-4dc3-B131-E946B44C8DD5}"
         ' The Text is passed with DWord kind, so it is converted to a 32-bit integer on write.
         ' Non-numeric text throws and LogPixels stays as it was.
         My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("LogPixels", dpiscale.Text, Microsoft.Win32.RegistryValueKind.DWord)
