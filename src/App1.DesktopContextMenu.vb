@@ -32,9 +32,9 @@ Partial Public Class App1
             ' Position comes from the selected item's text. If nothing is selected, SelectedItem
             ' is Nothing, ToString fails, and the entry is left without a Position.
             My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True).CreateSubKey("Create Restore Point").SetValue("Position", cbcreatecontext.SelectedItem.ToString, Microsoft.Win32.RegistryValueKind.String)
-            ' The script text comes from the TextFile1 resource and is rewritten on every apply.
+            ' The script text comes from the RestorePoint resource and is rewritten on every apply.
             ' Unchecking the option deletes only the registry key, not this file.
-            IO.File.WriteAllText("C:\RestorePoint.vbs", My.Resources.TextFile1)
+            IO.File.WriteAllText("C:\RestorePoint.vbs", My.Resources.RestorePoint)
         Else
             ' Passing False means a missing key raises no error, so unchecking an entry that was
             ' never added does nothing.

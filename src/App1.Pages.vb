@@ -626,7 +626,7 @@ Partial Public Class App1
     ''' entry does.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        IO.File.WriteAllText("C:\RestorePoint.vbs", My.Resources.TextFile1)
+        IO.File.WriteAllText("C:\RestorePoint.vbs", My.Resources.RestorePoint)
         Shell("WScript C:\RestorePoint.vbs")
     End Sub
 

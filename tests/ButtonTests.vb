@@ -68,7 +68,7 @@ Public Class ButtonTests
         Using form = StartProgram()
             Raise(form.Button5, "OnClick", EventArgs.Empty)
         End Using
-        Assert.Equal(Ultimate_Windows_Tweaker_3.My.Resources.TextFile1, File.ReadAllText(script))
+        Assert.Equal(Ultimate_Windows_Tweaker_3.My.Resources.RestorePoint, File.ReadAllText(script))
         Assert.True(StubsReported("WScript C:\RestorePoint.vbs"))
     End Sub
 

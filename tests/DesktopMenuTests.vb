@@ -23,7 +23,7 @@ Public Class DesktopMenuTests
             Assert.False(form.calculator.Checked)
         End Using
         Assert.Equal("explorer shell:::{ED7BA470-8E54-465E-825C-99712043E01C}", Shell().OpenSubKey("God Mode\Command").GetValue(""))
-        Assert.Equal(Ultimate_Windows_Tweaker_3.My.Resources.TextFile1, File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("SCRATCH"), "C:/RestorePoint.vbs")))
+        Assert.Equal(Ultimate_Windows_Tweaker_3.My.Resources.RestorePoint, File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("SCRATCH"), "C:/RestorePoint.vbs")))
     End Sub
 
     <Fact>

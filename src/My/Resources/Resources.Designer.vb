@@ -46,11 +46,11 @@ Namespace My.Resources
         End Property
 
         '''<summary>
-        '''  Looks up a localized string resource named TextFile1.
+        '''  Looks up a localized string resource named RestorePoint.
         '''</summary>
-        Public ReadOnly Property TextFile1() As String
+        Public ReadOnly Property RestorePoint() As String
             Get
-                Return ResourceManager.GetString("TextFile1", resourceCulture)
+                Return ResourceManager.GetString("RestorePoint", resourceCulture)
             End Get
         End Property
     End Module
