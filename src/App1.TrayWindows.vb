@@ -37,6 +37,4 @@ Partial Public Class App1
         End Try
     End Sub
 
-    'Required by the Windows Form Designer
-
 End Class

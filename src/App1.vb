@@ -57,6 +57,4 @@ Imports System.Runtime.InteropServices
     ''' </summary>
     Private Declare Auto Function ShowWindow Lib "user32" (ByVal hwnd As Integer, ByVal nCmdShow As Integer) As Integer
 
-    'Restart Desktop
-
 End Class
