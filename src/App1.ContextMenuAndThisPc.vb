@@ -94,10 +94,7 @@ Partial Public Class App1
 
     End Sub
 
-    ''' <summary>
-    ''' The handler is named paint_CheckedChanged, but it is wired to the paint1 checkbox.
-    ''' </summary>
-    Private Sub paint_CheckedChanged(sender As Object, e As EventArgs) Handles paint1.CheckedChanged
+    Private Sub paint1_CheckedChanged(sender As Object, e As EventArgs) Handles paint1.CheckedChanged
 
         If paint1.Checked = False Then
             cbpaint.Enabled = False

@@ -475,7 +475,7 @@ Partial Public Class App1
         textlefttoright.Text = lefttoright.Value
     End Sub
 
-    Private Sub righttoleft_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles righttoleft1.Scroll
+    Private Sub righttoleft1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles righttoleft1.Scroll
         textrighttoleft.Text = righttoleft1.Value
     End Sub
 
